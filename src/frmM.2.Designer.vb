@@ -1,0 +1,51 @@
+Partial Class frmM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ConstantsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MathToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoldToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConstFeigenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConstEmbryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PostFeigenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PostMascerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PhysicToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GravPostToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AvogadroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FaradeiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UskorenieToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ElectricityPostToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ElementaryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpInetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LicenseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents lblStatusBar As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tips As System.Windows.Forms.ToolTip
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DonateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalcTabs As System.Windows.Forms.TabControl
+    Friend WithEvents tabConverter As System.Windows.Forms.TabPage
+    Friend WithEvents tabGeometry As System.Windows.Forms.TabPage
+    Friend WithEvents tabCalculator As System.Windows.Forms.TabPage
+    Friend WithEvents cmdN1 As System.Windows.Forms.Button
+    Friend WithEvents cmdLog10 As System.Windows.Forms.Button
+    Friend WithEvents cmdPi As System.Windows.Forms.Button
+    Friend WithEvents cmdPlusMinus As System.Windows.Forms.Button
+    Friend WithEvents cmdSin As System.Windows.Forms.Button
+    Friend WithEvents cmdSqr As System.Windows.Forms.Button
+    Friend WithEvents cmdX2 As System.Windows.Forms.Button
+    Friend WithEvents cmdRnd As System.Windows.Forms.Button
+    Friend WithEvents cmdBack As System.Windows.Forms.Button
+    Friend WithEvents cmdResult As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmdLn As System.Windows.Forms.Button
+    Friend WithEvents cmdMod As System.Windows.Forms.Button
+End Class

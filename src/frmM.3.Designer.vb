@@ -1,0 +1,55 @@
+Partial Class frmM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmdDelen As System.Windows.Forms.Button
+    Friend WithEvents cmdDelen2 As System.Windows.Forms.Button
+    Friend WithEvents cmdDot As System.Windows.Forms.Button
+    Friend WithEvents cmd0 As System.Windows.Forms.Button
+    Friend WithEvents cmdCtg As System.Windows.Forms.Button
+    Friend WithEvents cmdAtn As System.Windows.Forms.Button
+    Friend WithEvents cmd1x As System.Windows.Forms.Button
+    Friend WithEvents cmdUmnozh As System.Windows.Forms.Button
+    Friend WithEvents cmd3 As System.Windows.Forms.Button
+    Friend WithEvents cmd2 As System.Windows.Forms.Button
+    Friend WithEvents cmd1 As System.Windows.Forms.Button
+    Friend WithEvents cmdTan As System.Windows.Forms.Button
+    Friend WithEvents cmdSqrY As System.Windows.Forms.Button
+    Friend WithEvents cmdXY As System.Windows.Forms.Button
+    Friend WithEvents cmdMinus As System.Windows.Forms.Button
+    Friend WithEvents cmd6 As System.Windows.Forms.Button
+    Friend WithEvents cmd5 As System.Windows.Forms.Button
+    Friend WithEvents cmd4 As System.Windows.Forms.Button
+    Friend WithEvents cmdCos As System.Windows.Forms.Button
+    Friend WithEvents cmdSqr3 As System.Windows.Forms.Button
+    Friend WithEvents cmdX3 As System.Windows.Forms.Button
+    Friend WithEvents cmdPlus As System.Windows.Forms.Button
+    Friend WithEvents cmd9 As System.Windows.Forms.Button
+    Friend WithEvents cmd8 As System.Windows.Forms.Button
+    Friend WithEvents cmd7 As System.Windows.Forms.Button
+    Friend WithEvents cmdErase As System.Windows.Forms.Button
+    Friend WithEvents txtResult As System.Windows.Forms.TextBox
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents cbConv As System.Windows.Forms.ComboBox
+    Friend WithEvents Result10 As System.Windows.Forms.TextBox
+    Friend WithEvents Result9 As System.Windows.Forms.TextBox
+    Friend WithEvents Result8 As System.Windows.Forms.TextBox
+    Friend WithEvents Result7 As System.Windows.Forms.TextBox
+    Friend WithEvents Result6 As System.Windows.Forms.TextBox
+    Friend WithEvents Result5 As System.Windows.Forms.TextBox
+    Friend WithEvents Result4 As System.Windows.Forms.TextBox
+    Friend WithEvents Result3 As System.Windows.Forms.TextBox
+    Friend WithEvents Result2 As System.Windows.Forms.TextBox
+    Friend WithEvents Result1 As System.Windows.Forms.TextBox
+    Friend WithEvents ResultName1 As System.Windows.Forms.Label
+    Friend WithEvents ResultName6 As System.Windows.Forms.Label
+    Friend WithEvents ResultName10 As System.Windows.Forms.Label
+    Friend WithEvents ResultName9 As System.Windows.Forms.Label
+    Friend WithEvents ResultName8 As System.Windows.Forms.Label
+    Friend WithEvents ResultName7 As System.Windows.Forms.Label
+    Friend WithEvents ResultName5 As System.Windows.Forms.Label
+    Friend WithEvents ResultName4 As System.Windows.Forms.Label
+    Friend WithEvents ResultName3 As System.Windows.Forms.Label
+    Friend WithEvents ResultName2 As System.Windows.Forms.Label
+    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents ResultName22 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Result112 As System.Windows.Forms.TextBox
+    Friend WithEvents Result11 As System.Windows.Forms.TextBox
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ResultName11 As System.Windows.Forms.Label
+    Friend WithEvents ResultName112 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblGeoKnow As System.Windows.Forms.Label
+    Friend WithEvents lblResGeoName As System.Windows.Forms.Label
+    Friend WithEvents gbPicture As System.Windows.Forms.Panel
+    Friend WithEvents lblPicture As System.Windows.Forms.Label
+    Friend WithEvents panelAdvancedCalc As System.Windows.Forms.Panel
+    Friend WithEvents btnPercentC As System.Windows.Forms.Button
+    Friend WithEvents tlpAdvancedCalc As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents panelStringCalc As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnUnDelString As System.Windows.Forms.Button
+    Friend WithEvents btnEraseString As System.Windows.Forms.Button
+    Friend WithEvents btnMinusString As System.Windows.Forms.Button
+    Friend WithEvents btnBackString As System.Windows.Forms.Button
+    Friend WithEvents btn3String As System.Windows.Forms.Button
+    Friend WithEvents btn2String As System.Windows.Forms.Button
+    Friend WithEvents btn6String As System.Windows.Forms.Button
+    Friend WithEvents btn5String As System.Windows.Forms.Button
+    Friend WithEvents btnUmnoString As System.Windows.Forms.Button
+    Friend WithEvents btnLeftString As System.Windows.Forms.Button
+    Friend WithEvents btnRightString As System.Windows.Forms.Button
+    Friend WithEvents btn4String As System.Windows.Forms.Button
+    Friend WithEvents btnDelString As System.Windows.Forms.Button
+    Friend WithEvents btnUpString As System.Windows.Forms.Button
+    Friend WithEvents btn7String As System.Windows.Forms.Button
+    Friend WithEvents btn1String As System.Windows.Forms.Button
+    Friend WithEvents btn0String As System.Windows.Forms.Button
+    Friend WithEvents btn8String As System.Windows.Forms.Button
+    Friend WithEvents btn9String As System.Windows.Forms.Button
+    Friend WithEvents btnDotString As System.Windows.Forms.Button
+    Friend WithEvents btnResultString As System.Windows.Forms.Button
+    Friend WithEvents btnPlusString As System.Windows.Forms.Button
+    Friend WithEvents txtResultString As System.Windows.Forms.TextBox
+    Friend WithEvents btnModString As System.Windows.Forms.Button
+    Friend WithEvents lblResFormula As System.Windows.Forms.Label
+    Friend WithEvents tabFinance As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel7 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lbFinance As System.Windows.Forms.ListBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents dtpValuteDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtValValute As System.Windows.Forms.TextBox
+    Friend WithEvents cbValute As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chCom As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chRemSum As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lblCreditPercentOnly As System.Windows.Forms.Label
+    Friend WithEvents lblCreditVal4 As System.Windows.Forms.Label
+    Friend WithEvents lvsResult As System.Windows.Forms.ListView
+    Friend WithEvents chResult As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chSumSum As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMainSum As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chPercentSum As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chComSum As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chRemSumSum As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblCreditEffect As System.Windows.Forms.Label
+    Friend WithEvents lblCreditVal6 As System.Windows.Forms.Label
+    Friend WithEvents txtCreditPrePay As System.Windows.Forms.TextBox
+    Friend WithEvents cbCreditPrePay As System.Windows.Forms.CheckBox
+    Friend WithEvents lblCreditVal5 As System.Windows.Forms.Label
+    Friend WithEvents llblCreditHelp As System.Windows.Forms.LinkLabel
+    Friend WithEvents tabStart As System.Windows.Forms.TabPage
+    Friend WithEvents panelFinance As System.Windows.Forms.Panel
+    Friend WithEvents panelSCredit As System.Windows.Forms.Panel
+    Friend WithEvents sllblFinanceCredit As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblFinanceValutes As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents panelGeoCalc As System.Windows.Forms.Panel
+    Friend WithEvents panelSCalc As System.Windows.Forms.Panel
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents sllblCalcAdvanced As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblCalcAll As System.Windows.Forms.LinkLabel
+    Friend WithEvents panelSGeo As System.Windows.Forms.Panel
+    Friend WithEvents sllblGeoTriangle As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblGeoAll As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblGeoCilindr As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents sllblGeoSfera As System.Windows.Forms.LinkLabel
+    Friend WithEvents panelConv As System.Windows.Forms.Panel
+    Friend WithEvents panelSConv As System.Windows.Forms.Panel
+    Friend WithEvents sllblConvTime As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblConvAll As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblConvRazmer As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents sllblConvInform As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblConvRadio As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblConvMechanica As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblConvDvizhen As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents sllblFinanceAll As System.Windows.Forms.LinkLabel
+    Friend WithEvents panelSCalcs As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+End Class

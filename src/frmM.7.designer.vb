@@ -1,0 +1,50 @@
+Partial Class frmM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents panelSHelp As System.Windows.Forms.Panel
+    Friend WithEvents llblNewsAll As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents llblNews1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents llblNews2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblGeoConus As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblGeoTrapets As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblGeoOkruzh As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblGeoRomb As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblGeoParall As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblConvSpeedV As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblConvChemist As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblConvEnerg As System.Windows.Forms.LinkLabel
+    Friend WithEvents sllblConvOther As System.Windows.Forms.LinkLabel
+    Friend WithEvents llblNews3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents sllblSimpleCalc As System.Windows.Forms.LinkLabel
+    Friend WithEvents panelSHelps As System.Windows.Forms.Panel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents llblBlog As System.Windows.Forms.LinkLabel
+    Friend WithEvents llblVideo As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblVideo As System.Windows.Forms.Label
+    Friend WithEvents pbVideo As System.Windows.Forms.PictureBox
+    Friend WithEvents panelSVideo As System.Windows.Forms.Panel
+    Friend WithEvents llblCenterHelp As System.Windows.Forms.LinkLabel
+    Friend WithEvents llblBugReport As System.Windows.Forms.LinkLabel
+    Friend WithEvents llblFaq As System.Windows.Forms.LinkLabel
+    Friend WithEvents panelLoadStart As System.Windows.Forms.Panel
+    Friend WithEvents txtDescription As System.Windows.Forms.Label
+    Friend WithEvents pbarDownload As System.Windows.Forms.ProgressBar
+    Friend WithEvents TimerCheckUpdate As System.Windows.Forms.Timer
+    Friend WithEvents lblNewVerAvailable As System.Windows.Forms.Label
+    Friend WithEvents panelSMain As System.Windows.Forms.Panel
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents btnDownload As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblCurVers As System.Windows.Forms.Label
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents lvCalcString As System.Windows.Forms.ListView
+    Friend WithEvents chNum As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chValueS As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chResultS As System.Windows.Forms.ColumnHeader
+    Friend WithEvents panelCalcStr2 As System.Windows.Forms.Panel
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents btnCalcStringListErase As System.Windows.Forms.Button
+    Friend WithEvents panelCalcStr1 As System.Windows.Forms.Panel
+    Friend WithEvents panelCalcStr0 As System.Windows.Forms.Panel
+End Class
