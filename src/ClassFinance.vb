@@ -386,4 +386,6 @@ Partial Public Class ClassFinance
         End If
     End Sub
 
+    Public Sub ValuteConv()
+    End Sub
 End Class

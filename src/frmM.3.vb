@@ -51,7 +51,7 @@ Partial Public Class frmM
         SaveIn = 3
         ConstantsToolStripMenuItem.Visible = True
     End Sub
-    Private Sub FinanceToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CalculatorToolStripMenuItem.Click
+    Private Sub FinanceToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FinanceToolStripMenuItem.Click
         CalcTabs.SelectedIndex = 4
         SaveIn = 4
         ConstantsToolStripMenuItem.Visible = False

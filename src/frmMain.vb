@@ -24,7 +24,18 @@ Partial Public Class frmM
     Dim sPath5 As String = (System.IO.Path.Combine(System.Environment.GetFolderPath(System.Environment.SpecialFolder.ApplicationData), ""))
 
     Public Sub New()
+        System.IO.Directory.CreateDirectory(sPath5 + "/CalcExcess/Data")
         InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Shows or hides a tab page: a shown page is put back at index, a hidden one is taken out.
+    ''' </summary>
+    Public Sub TabShow(ByVal tabs As TabControl, ByVal page As TabPage, ByVal show As Boolean, ByVal index As Integer)
+        If show Then
+            If Not tabs.TabPages.Contains(page) Then tabs.TabPages.Insert(index, page)
+        Else : tabs.TabPages.Remove(page)
+        End If
     End Sub
 
     '-----------------------------------обработка нажатий на кнопки-------------------------------------------------------------------------------------
@@ -148,8 +159,7 @@ Partial Public Class frmM
                    SaveCbConv17, SaveCbConv18, SaveCbConv19, SaveCbConv20, SaveCbConv21, SaveCbConv22, SaveCbConv23, SaveCbConv24, SaveCbConv25, SaveCbConv26, _
                    SaveCbConv27, SaveCbConv28, SaveCbConv29, SaveCbConv30, SaveCbConv31, SaveCbConv32, SaveCbConv33, SaveCbConv34, SaveCbConv35, SaveCbConv36, _
                    SaveCbConv37, SaveCbConv38, SaveCbConv39, SaveCbConv40, cbAutostart, cbCheckUpdate, cbDontStartPage, cbCopyResultString, cbDontEnterFiz, nudStringCalcLimit, nudStringCalcRound, cbSaveValute, nudValuteRound, cbSelectPopValute, cbShowCountryIcons, cbActivCreditHelper, SaveFin, SaveFinValute, cbSaveFinance}
-        ' File.WriteAllLines does not create folders, so CalcExcess/Data must already exist under
-        ' AppData or closing throws.
+        ' File.WriteAllLines does not create folders; New creates CalcExcess/Data under AppData.
         System.IO.File.WriteAllLines(sPath5 + "/CalcExcess/Data/options.txt", s, System.Text.Encoding.Default)
     End Sub
 
