@@ -548,7 +548,8 @@ Partial Public Class frmM
             cbCreditPeriodMY.SelectedIndex = 0
         End If
     End Sub
-    Private Sub panelCreditResult_Paint(sender As Object, e As PaintEventArgs) Handles panelCreditResult.Paint
+    Private Sub panelCreditResult_Paint(sender As Object, e As PaintEventArgs) Handles panelCreditResult.Paint, panelFin1.Paint, panelFinance.Paint, panelValuteConv.Paint, panelCredit.Paint, _
+        Panel2.Paint, panelSMain.Paint, panelSCalc.Paint, panelSCalcs.Paint, panelSConv.Paint, panelSGeo.Paint, panelSCredit.Paint, panelSHelp.Paint, panelSHelps.Paint, panelSVideo.Paint
         e.Graphics.SmoothingMode = Drawing.Drawing2D.SmoothingMode.AntiAlias
         ' Draws a light shadow shifted 2 px right, then the lighter face over it, then the border.
         ' Order matters because each later draw covers the earlier one. Sizes come from the
@@ -557,7 +558,8 @@ Partial Public Class frmM
         e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(249, 249, 249)), New Rectangle(1, 0, sender.Width - 3, sender.Height - 4))
         e.Graphics.DrawRectangle(New Pen(Color.FromArgb(214, 214, 214)), 0, 0, sender.Width - 2, sender.Height - 3)
     End Sub
-    Private Sub panelAdvancedCalc_Paint(sender As Object, e As PaintEventArgs) Handles panelAdvancedCalc.Paint
+    Private Sub panelAdvancedCalc_Paint(sender As Object, e As PaintEventArgs) Handles panelAdvancedCalc.Paint, panelCalcA1.Paint, panelCalcA2.Paint, panelCalcStr0.Paint, panelCalcStr1.Paint, panelCalcStr2.Paint, panelStringCalc.Paint, _
+        panelConv.Paint, panelConv1.Paint, panelConv2.Paint, panelGeo1.Paint, panelGeo2.Paint, panelGeoCalc.Paint
         e.Graphics.SmoothingMode = Drawing.Drawing2D.SmoothingMode.AntiAlias
         ' Fill first, then an outer Gainsboro border and an inner white line one pixel in, which
         ' gives a raised edge.
