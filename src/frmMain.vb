@@ -24,7 +24,9 @@ Partial Public Class frmM
     Dim sPath5 As String = (System.IO.Path.Combine(System.Environment.GetFolderPath(System.Environment.SpecialFolder.ApplicationData), ""))
 
     Public Sub New()
+        ' On the first start the data folder is made and gets the default options shipped beside the program.
         System.IO.Directory.CreateDirectory(sPath5 + "/CalcExcess/Data")
+        If Not System.IO.File.Exists(sPath5 + "/CalcExcess/Data/options.txt") Then System.IO.File.Copy(System.IO.Path.GetDirectoryName(GetType(frmM).Assembly.Location) + "/Data/options.txt", sPath5 + "/CalcExcess/Data/options.txt")
         InitializeComponent()
     End Sub
 
