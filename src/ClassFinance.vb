@@ -2,7 +2,7 @@ Partial Public Class ClassFinance
     ''' <summary>
     ''' Each currency has three fields: a v field for the rate, an n field for the list name and a c
     ''' field for the code. Adding a currency means a field of each kind plus a branch in all three
-    ''' methods. A v field stays 0 until GetCurValute finds its code, and keeps its last value if a
+    ''' methods and a rate in ValuteConv. A v field stays 0 until GetCurValute finds its code, and keeps its last value if a
     ''' later response lacks that code.
     ''' </summary>
     Public vAUD As Double
@@ -386,6 +386,17 @@ Partial Public Class ClassFinance
         End If
     End Sub
 
+    ''' <summary>
+    ''' Converts the amount in frmM.txtValValute, in the currency chosen in frmM.cbValute (the
+    ''' rouble first, then the v fields in their order), into each currency of frmM.lvValuteConv's
+    ''' rows, which stand in the order of the v fields, rounded to frmM.nudValuteRound digits.
+    ''' </summary>
     Public Sub ValuteConv()
+        ' Roubles per unit, the rouble's own rate 1 first, so an index of cbValute is an index here.
+        Dim Rates() As Double = {1, vAUD, vAZN, vAMD, vBYR, vBGN, vBRL, vHUF, vKRW, vDKK, vUSD, vEUR, vINR, vKZT, vCAD, vKGS, vCNY, vMDL, vTMT, vNOK, vPLN, vRON, vSGD, vTJS, vTRY, vUZS, vUAH, vGBP, vCZK, vSEK, vCHF, vZAR, vJPY}
+        Dim Roubles As Double = CDbl(frmM.txtValValute.Text) * Rates(frmM.cbValute.SelectedIndex)
+        For i As Integer = 0 To 31
+            frmM.lvValuteConv.Items(i).SubItems(1).Text = Math.Round(Roubles / Rates(i + 1), frmM.nudValuteRound)
+        Next
     End Sub
 End Class

@@ -11,8 +11,8 @@ Public Class ClassOptions
 
         If frmM.lbFinance.SelectedIndex = 0 Then
             frmM.SaveFin = 0
-            ' Copies the currency index only for 0 to 31, so index 5 stores 5; with no currency
-            ' selected (-1) or an index above 31, SaveFinValute keeps its earlier value.
+            ' Copies the currency index for 0 to 32, the rouble and the 32 currencies, so index 5
+            ' stores 5; with no currency selected (-1), SaveFinValute keeps its earlier value.
             If frmM.cbValute.SelectedIndex = 0 Then frmM.SaveFinValute = 0
             If frmM.cbValute.SelectedIndex = 1 Then frmM.SaveFinValute = 1
             If frmM.cbValute.SelectedIndex = 2 Then frmM.SaveFinValute = 2
@@ -46,6 +46,7 @@ Public Class ClassOptions
             If frmM.cbValute.SelectedIndex = 29 Then frmM.SaveFinValute = 29
             If frmM.cbValute.SelectedIndex = 30 Then frmM.SaveFinValute = 30
             If frmM.cbValute.SelectedIndex = 31 Then frmM.SaveFinValute = 31
+            If frmM.cbValute.SelectedIndex = 32 Then frmM.SaveFinValute = 32
         End If
 
         ' Only SaveFin changes here; SaveFinValute keeps whatever the first option last stored.
