@@ -1,0 +1,69 @@
+Public Class MainFormTests
+    Private Shared ReadOnly Data As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "CalcExcess/Data")
+
+    ' The options the program's first start puts in the data folder; MainForm's Load reads them and its closing overwrites them.
+    Private Shared Sub DefaultOptions()
+        IO.Directory.CreateDirectory(Data)
+        IO.File.Copy(IO.Path.GetDirectoryName(GetType(CalcExcess.MainForm).Assembly.Location) & "/Data/options.txt", Data & "/options.txt", True)
+    End Sub
+
+    Private Shared Function Shown() As CalcExcess.MainForm
+        DefaultOptions()
+        Dim f = CalcExcess.My.MyProject.Forms.MainForm
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Sub Closed(f As CalcExcess.MainForm)
+        f.Close()
+        DefaultOptions()
+    End Sub
+
+    Private Shared Sub Press(ParamArray keys() As Button)
+        For Each k In keys : k.PerformClick() : Next
+    End Sub
+
+    <Fact>
+    Public Sub CalculatorAddsTwelveAndThirty()
+        Dim f = Shown()
+        f.CalculatorToolStripMenuItem.PerformClick()
+        Press(f.cmd1, f.cmd2, f.cmdPlus, f.cmd3, f.cmd0, f.cmdResult)
+        Assert.Equal("42", f.txtResult.Text)
+        Closed(f)
+    End Sub
+
+    <Fact>
+    Public Sub EachOperatorKeyCaptionChoosesItsOperation()
+        Dim f = Shown()
+        f.CalculatorToolStripMenuItem.PerformClick()
+        For Each c In {Tuple.Create(f.cmdMinus, "5"), Tuple.Create(f.cmdUmnozh, "14"), Tuple.Create(f.cmdDelen, "3.5"), Tuple.Create(f.cmdDelen2, "3"), Tuple.Create(f.cmdMod, "1")}
+            Press(f.cmd7, c.Item1, f.cmd2, f.cmdResult)
+            Assert.Equal(c.Item2, f.txtResult.Text)
+        Next
+        f.cmdErase.PerformClick()
+        Assert.Equal("", f.txtResult.Text)
+        Closed(f)
+    End Sub
+
+    <Fact>
+    Public Sub BugReportMenuOpensTheBugReportPage()
+        ' Mono first runs a program found under the address itself, so a script there stands in for the browser.
+        Dim d = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim page = d & "/http:/calcexcess.example/support/bug-report-ru.html"
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(page))
+        IO.File.WriteAllText(page, "#!/bin/sh" & vbLf & "touch " & d & "/opened" & vbLf)
+        Process.Start("chmod", "+x " & page).WaitForExit()
+        Dim f = Shown()
+        Dim cwd = Environment.CurrentDirectory
+        Environment.CurrentDirectory = d
+        f.BugReportToolStripMenuItem.PerformClick()
+        Environment.CurrentDirectory = cwd
+        For i = 1 To 50
+            If IO.File.Exists(d & "/opened") Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(IO.File.Exists(d & "/opened"))
+        Closed(f)
+    End Sub
+End Class
