@@ -251,7 +251,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub txtResult_KeyPress_1(sender As Object, e As KeyPressEventArgs) Handles txtResult.KeyPress
-        txtResult.Text = Replace(txtResult.Text, ",", ".")
+        txtResult.Text = txtResult.Text.Replace(",", ".")
         txtResult.MaxLength = Convert.ToInt32(frmOptions.NumericUpDown1.Value)
 
         Dim m As Boolean = False
@@ -276,7 +276,7 @@ Partial Public Class MainForm
     Private Sub txtResult_TextChanged_1(sender As Object, e As EventArgs) Handles txtResult.TextChanged
         ' Assigning Text back raises this event again. The second pass finds no comma, so the
         ' value is unchanged and the event stops there.
-        txtResult.Text = Replace(txtResult.Text, ",", ".")
+        txtResult.Text = txtResult.Text.Replace(",", ".")
         txtResult.MaxLength = Convert.ToInt32(frmOptions.NumericUpDown1.Value)
         'нельзя в начале набора вводить
         If txtResult.Text = "0" Then

@@ -285,11 +285,11 @@ Partial Public Class MainForm
 
         ' Math.Round results are turned into text with the current culture, which may use a comma;
         ' this pass keeps the displayed separator a dot.
-        Result12.Text = Replace(Result12.Text, ",", ".")
-        Result22.Text = Replace(Result22.Text, ",", ".")
-        Result32.Text = Replace(Result32.Text, ",", ".")
-        Result42.Text = Replace(Result42.Text, ",", ".")
-        Result52.Text = Replace(Result52.Text, ",", ".")
+        Result12.Text = Result12.Text.Replace(",", ".")
+        Result22.Text = Result22.Text.Replace(",", ".")
+        Result32.Text = Result32.Text.Replace(",", ".")
+        Result42.Text = Result42.Text.Replace(",", ".")
+        Result52.Text = Result52.Text.Replace(",", ".")
 
     End Sub
 
@@ -299,19 +299,19 @@ Partial Public Class MainForm
     ''' would stop at a comma.
     ''' </summary>
     Private Sub Result12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Result12.TextChanged
-        Result12.Text = Replace(Result12.Text, ",", ".")
+        Result12.Text = Result12.Text.Replace(",", ".")
     End Sub
     Private Sub Result22_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Result22.TextChanged
-        Result22.Text = Replace(Result22.Text, ",", ".")
+        Result22.Text = Result22.Text.Replace(",", ".")
     End Sub
     Private Sub Result32_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Result32.TextChanged
-        Result32.Text = Replace(Result32.Text, ",", ".")
+        Result32.Text = Result32.Text.Replace(",", ".")
     End Sub
     Private Sub Result42_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Result42.TextChanged
-        Result42.Text = Replace(Result42.Text, ",", ".")
+        Result42.Text = Result42.Text.Replace(",", ".")
     End Sub
     Private Sub Result52_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Result52.TextChanged
-        Result52.Text = Replace(Result52.Text, ",", ".")
+        Result52.Text = Result52.Text.Replace(",", ".")
     End Sub
     Private Sub PreferencesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreferencesToolStripMenuItem.Click
         Call frmOptions.Show()

@@ -720,53 +720,53 @@ Partial Public Class frmM
         ' comma ("2,5" would read as 2). Assigning Text raises TextChanged again, but the second
         ' pass finds no comma and changes nothing. Every ResultN handler below keeps the same
         ' rule.
-        Result1.Text = Replace(Result1.Text, ",", ".")
+        Result1.Text = Result1.Text.Replace(",", ".")
     End Sub
 
 
     Private Sub Result2_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result2.TextChanged
-        Result2.Text = Replace(Result2.Text, ",", ".")
+        Result2.Text = Result2.Text.Replace(",", ".")
     End Sub
 
 
     Private Sub Result3_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result3.TextChanged
-        Result3.Text = Replace(Result3.Text, ",", ".")
+        Result3.Text = Result3.Text.Replace(",", ".")
     End Sub
 
     Private Sub Result4_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result4.TextChanged
-        Result4.Text = Replace(Result4.Text, ",", ".")
+        Result4.Text = Result4.Text.Replace(",", ".")
     End Sub
 
     Private Sub Result5_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result5.TextChanged
-        Result5.Text = Replace(Result5.Text, ",", ".")
+        Result5.Text = Result5.Text.Replace(",", ".")
     End Sub
 
     Private Sub Result6_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result6.TextChanged
-        Result6.Text = Replace(Result6.Text, ",", ".")
+        Result6.Text = Result6.Text.Replace(",", ".")
     End Sub
 
     Private Sub Result7_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result7.TextChanged
-        Result7.Text = Replace(Result7.Text, ",", ".")
+        Result7.Text = Result7.Text.Replace(",", ".")
     End Sub
 
     Private Sub Result8_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result8.TextChanged
-        Result8.Text = Replace(Result8.Text, ",", ".")
+        Result8.Text = Result8.Text.Replace(",", ".")
     End Sub
     
     Private Sub Result9_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result9.TextChanged
-        Result9.Text = Replace(Result9.Text, ",", ".")
+        Result9.Text = Result9.Text.Replace(",", ".")
     End Sub
 
     Private Sub Result10_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result10.TextChanged
-        Result10.Text = Replace(Result10.Text, ",", ".")
+        Result10.Text = Result10.Text.Replace(",", ".")
     End Sub
 
     Private Sub Result11_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result11.TextChanged
-        Result11.Text = Replace(Result11.Text, ",", ".")
+        Result11.Text = Result11.Text.Replace(",", ".")
     End Sub
 
     Private Sub Result112_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result112.TextChanged
-        Result112.Text = Replace(Result112.Text, ",", ".")
+        Result112.Text = Result112.Text.Replace(",", ".")
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
@@ -781,19 +781,19 @@ Partial Public Class frmM
     ''' Same comma-to-point rule as Result1.
     ''' </summary>
     Private Sub Result12_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result12.TextChanged
-        Result12.Text = Replace(Result12.Text, ",", ".")
+        Result12.Text = Result12.Text.Replace(",", ".")
     End Sub
 
     Private Sub Result22_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result22.TextChanged
-        Result22.Text = Replace(Result22.Text, ",", ".")
+        Result22.Text = Result22.Text.Replace(",", ".")
     End Sub
 
     Private Sub Result32_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result32.TextChanged
-        Result32.Text = Replace(Result32.Text, ",", ".")
+        Result32.Text = Result32.Text.Replace(",", ".")
     End Sub
 
     Private Sub Result42_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result42.TextChanged
-        Result42.Text = Replace(Result42.Text, ",", ".")
+        Result42.Text = Result42.Text.Replace(",", ".")
     End Sub
 
 End Class

@@ -58,7 +58,7 @@ Partial Public Class frmM
         End If
     End Sub
 
-    Dim mode As Char = "r"
+    Public mode As Char = "r"
     Private WithEvents wc2 As New System.Net.WebClient
     Private WithEvents wc As New System.Net.WebClient
     Dim fils As Integer = 0
@@ -121,7 +121,7 @@ Partial Public Class frmM
 
     Private Sub txtResult_KeyPress_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtResult.KeyPress
         ' Ограничения на ввод данных в txtResult
-        txtResult.Text = Replace(txtResult.Text, ",", ".")
+        txtResult.Text = txtResult.Text.Replace(",", ".")
         ' Typing is limited to the same length that numbers() enforces for the digit buttons.
         txtResult.MaxLength = NumericUpDown1
         ' Allows digits, backspace and one "." only; a second dot is rejected once the text
@@ -133,7 +133,7 @@ Partial Public Class frmM
 
     Private Sub txtResult_TextChanged_1(sender As Object, e As EventArgs) Handles txtResult.TextChanged
         'запрет на введение нуля в начало числа
-        txtResult.Text = Replace(txtResult.Text, ",", ".")
+        txtResult.Text = txtResult.Text.Replace(",", ".")
         txtResult.MaxLength = NumericUpDown1
         ' With the text exactly "0", the zero button is disabled so the number cannot start with
         ' "00".

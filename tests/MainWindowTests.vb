@@ -1,13 +1,68 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class MainWindowTests
-    <Fact>
-    Public Sub MainWindowLoadsWithItsFiveTabs()
+    Private Shared ReadOnly OptionsFile As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "CalcExcess/Data/options.txt")
+
+    Private Shared Function Started() As CalcExcess.frmM
         Dim f = CalcExcess.My.MyProject.Forms.frmM
         f.Show()
         Application.DoEvents()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub MainWindowLoadsWithItsFiveTabs()
+        Dim f = Started()
         Assert.Equal(5, f.CalcTabs.TabPages.Count)
         Assert.Same(f.tabStart, f.CalcTabs.TabPages(0))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ToolsMenuLandsOnEachTabAndViewTogglesTheStatusBar()
+        Dim f = Started()
+        f.CalculatorToolStripMenuItem.PerformClick()
+        Assert.Equal(3, f.CalcTabs.SelectedIndex)
+        f.FinanceToolStripMenuItem.PerformClick()
+        Assert.Equal(4, f.CalcTabs.SelectedIndex)
+        Dim shown = f.StatusStrip1.Visible
+        f.StatusBarToolStripMenuItem.PerformClick()
+        Assert.NotEqual(shown, f.StatusStrip1.Visible)
+        Assert.Equal(If(shown, 675, 700), f.Height)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OptionsOkSavesAndAppliesAndClosingKeepsTheStateForTheNextStart()
+        Dim f = Started()
+        f.PreferencesToolStripMenuItem.PerformClick()
+        Dim o = CalcExcess.My.MyProject.Forms.frmOptions
+        o.cbDontStartPage.Checked = True
+        o.OK_Button.PerformClick()
+        Assert.Equal(4, f.CalcTabs.TabPages.Count)
+        Assert.Equal("True", System.IO.File.ReadAllLines(OptionsFile)(58))
+        f.PreferencesToolStripMenuItem.PerformClick()
+        o.cbDontStartPage.Checked = False
+        o.OK_Button.PerformClick()
+        Assert.Equal(0, f.CalcTabs.TabPages.IndexOf(f.tabStart))
+        f.StatusBarToolStripMenuItem.PerformClick()
+        Dim shown = f.StatusStrip1.Visible
+        f.Close()
+        f = Started()
+        Assert.Equal(shown, f.StatusStrip1.Visible)
+        f.StatusBarToolStripMenuItem.PerformClick()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LicenceWindowOpensFromTheHelpMenuAndCloses()
+        Dim f = Started()
+        f.LicenseToolStripMenuItem.PerformClick()
+        Dim l = CalcExcess.My.MyProject.Forms.frmLicense
+        Assert.True(l.Visible)
+        Assert.True(l.txtLicense.ReadOnly)
+        l.btnClose.PerformClick()
+        Assert.False(l.Visible)
         f.Close()
     End Sub
 End Class
