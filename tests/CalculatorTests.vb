@@ -2,17 +2,14 @@ Imports System.Reflection
 Imports CalcExcess
 
 Public Class CalculatorTests
-    ' The window on a page of the Calculator tab (1 keypad, 0 expressions), with the options'
-    ' defaults put into frmM's fields, as Options' OK puts them (Load brings back what the
-    ' previous test's window saved).
+    ' The window on a page of the Calculator tab (1 keypad, 0 expressions). Load brings back the
+    ' options the previous test's window saved, so those the tests change go back to their
+    ' defaults, as Options' OK puts them into frmM's fields.
     Private Function Open(page As Integer) As frmM
         Dim f = CalcExcess.My.MyProject.Forms.frmM
         f.Show()
         Application.DoEvents()
-        f.NumericUpDown1 = 40
         f.NumericUpDown2 = 13
-        f.nudStringCalcLimit = 60
-        f.nudStringCalcRound = 13
         f.CheckBox1 = False
         f.CheckBox2 = False
         f.cbCopyResultString = False
