@@ -1,0 +1,102 @@
+Imports System.Net
+Imports System.Reflection
+
+''' <summary>What the tests of the stand-ins' jobs share (stubs/env has started the server stand-in).</summary>
+Module StandIns
+    Public Const BrowserLog = "/tmp/calcexcess-browser.log"
+
+    ''' <summary>Runs the action as if the server stand-in were stopped: every request goes to a closed port.</summary>
+    Sub WithoutServer(action As Action)
+        Dim proxy = WebRequest.DefaultWebProxy
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:9")
+        Try
+            action()
+        Finally
+            WebRequest.DefaultWebProxy = proxy
+        End Try
+    End Sub
+
+    ''' <summary>Lets the window handle its events until done() holds, 15 seconds at most.</summary>
+    Sub WaitFor(done As Func(Of Boolean))
+        Dim until = Now.AddSeconds(15)
+        Do Until done() OrElse Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Raises a link's LinkClicked, or another control's Click, as a mouse click does.</summary>
+    Sub ClickOn(c As Control)
+        If TypeOf c Is LinkLabel Then
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New LinkLabelLinkClickedEventArgs(Nothing)})
+        Else
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        End If
+    End Sub
+
+    Function LastOpened() As String
+        Return If(IO.File.Exists(BrowserLog), IO.File.ReadAllLines(BrowserLog).LastOrDefault(), Nothing)
+    End Function
+End Module
+
+Public Class StandInsTests
+    <Fact>
+    Public Sub RatesOfADateAreThatDatesTableAndOfAnUnknownDateTheLatestEarlierOne()
+        Dim f = CalcExcess.My.MyProject.Forms.frmM
+        f.Show()
+        Application.DoEvents()
+        Dim finance As New CalcExcess.ClassFinance
+        f.dtpValuteDate.Value = #2/2/2016#
+        finance.GetCurValute()
+        Assert.Equal(77.9023, finance.vUSD)
+        Assert.Equal(64.411, finance.vJPY)
+        f.dtpValuteDate.Value = #2/29/2016 3:15:00 PM#
+        finance.GetCurValute()
+        Assert.Equal(77.9023, finance.vUSD)
+        f.dtpValuteDate.Value = #3/1/2016#
+        finance.GetCurValute()
+        Assert.Equal(75.9406, finance.vUSD)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RatesOfAMalformedDateAreAnErrorAnswer()
+        Dim ex = Assert.Throws(Of WebException)(Function() New WebClient().DownloadString("http://www.cbr.ru/scripts/XML_daily.asp?date_req=31.02.2016"))
+        Assert.Equal(HttpStatusCode.BadRequest, CType(ex.Response, HttpWebResponse).StatusCode)
+    End Sub
+
+    <Fact>
+    Public Sub CheckUpdateShowsTheServersVersionInformationAndDate()
+        Dim c As New CalcExcess.CheckUpdate
+        c.Show()
+        Application.DoEvents()
+        Assert.Equal("1.9.0", c.lblCurVersion.Text)
+        Assert.Equal("от 15.03.2016", c.lblDate.Text)
+        Assert.StartsWith("Добавлены курсы валют на любую дату" + vbNewLine + "-  Исправлены ошибки", c.txtInfoUpdate.Text)
+        Assert.Equal("Установить обновление - 1.9.0", c.cmdDownload.Text)
+        c.Close()
+    End Sub
+
+    <Fact>
+    Public Sub WithoutTheServerCheckUpdateSaysItCannotConnect()
+        WithoutServer(Sub()
+                          Dim c As New CalcExcess.CheckUpdate
+                          c.Show()
+                          Application.DoEvents()
+                          Assert.StartsWith("Извините, но CalcExcess не может проверить наличие обновлений", c.txtInfoUpdate.Text)
+                          Assert.Equal("Технические проблемы. Попробуйте позже. ", c.Label5.Text)
+                          c.Close()
+                      End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HelpMenuOpensTheHelpPageInTheBrowser()
+        Dim f = CalcExcess.My.MyProject.Forms.frmM
+        f.Show()
+        Application.DoEvents()
+        f.HelpInetToolStripMenuItem.PerformClick()
+        WaitFor(Function() LastOpened() = "http://calc-author.example/calcexcess/help.html")
+        Assert.Equal("http://calc-author.example/calcexcess/help.html", LastOpened())
+        f.Close()
+    End Sub
+End Class
