@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 Partial Public Class frmM
     '-----------------------------------стартовая страница-------------------------------------------------------------------------------------
     ''' <summary>
@@ -49,7 +47,7 @@ Partial Public Class frmM
         pbarDownload.Value = e.ProgressPercentage
     End Sub
 
-    Private Sub wc_DownloadFileCompleted(sender As Object, e As AsyncCompletedEventArgs) Handles wc.DownloadFileCompleted
+    Private Sub wc_DownloadFileCompleted(sender As Object, e As ComponentModel.AsyncCompletedEventArgs) Handles wc.DownloadFileCompleted
         pbarDownload.Value = 100
     End Sub
 

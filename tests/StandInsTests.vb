@@ -34,8 +34,12 @@ Module StandIns
         End If
     End Sub
 
-    Function LastOpened() As String
-        Return If(IO.File.Exists(BrowserLog), IO.File.ReadAllLines(BrowserLog).LastOrDefault(), Nothing)
+    ''' <summary>The address the browser stand-in was asked to open by the action.</summary>
+    Function Opened(action As Action) As String
+        IO.File.Delete(BrowserLog)
+        action()
+        WaitFor(Function() IO.File.Exists(BrowserLog) AndAlso New IO.FileInfo(BrowserLog).Length > 0)
+        Return IO.File.ReadAllText(BrowserLog).Trim()
     End Function
 End Module
 
@@ -94,9 +98,7 @@ Public Class StandInsTests
         Dim f = CalcExcess.My.MyProject.Forms.frmM
         f.Show()
         Application.DoEvents()
-        f.HelpInetToolStripMenuItem.PerformClick()
-        WaitFor(Function() LastOpened() = "http://calc-author.example/calcexcess/help.html")
-        Assert.Equal("http://calc-author.example/calcexcess/help.html", LastOpened())
+        Assert.Equal("http://calc-author.example/calcexcess/help.html", Opened(AddressOf f.HelpInetToolStripMenuItem.PerformClick))
         f.Close()
     End Sub
 End Class

@@ -36,13 +36,9 @@ Public Class StartPageTests
     <Fact>
     Public Sub StartPageLinksOpenTheirAddressesInTheBrowser()
         Dim f = StartPage()
-        For Each link In {New With {.c = CType(f.llblNews2, Control), .url = "http://calcexcess.example/news/credit-calculator.html"},
-                          New With {.c = CType(f.pbVideo, Control), .url = "http://calcexcess.example/video/valute-converter.html"},
-                          New With {.c = CType(f.llblBugReport, Control), .url = "http://calcexcess.example/support/bug-report-ru.html"}}
-            ClickOn(link.c)
-            WaitFor(Function() LastOpened() = link.url)
-            Assert.Equal(link.url, LastOpened())
-        Next
+        Assert.Equal("http://calcexcess.example/news/credit-calculator.html", Opened(Sub() ClickOn(f.llblNews2)))
+        Assert.Equal("http://calcexcess.example/video/valute-converter.html", Opened(Sub() ClickOn(f.pbVideo)))
+        Assert.Equal("http://calcexcess.example/support/bug-report-ru.html", Opened(Sub() ClickOn(f.llblBugReport)))
         f.Close()
     End Sub
 
