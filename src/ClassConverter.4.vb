@@ -4,7 +4,8 @@ Imports System.Math
 Partial Public Class ClassConverter
     ''' <summary>
     ''' Records the current category and its drop-down choice on frmM each time it runs. The
-    ''' category index from ListBox1 goes to SaveConv. The option index from cbConv goes to the one
+    ''' category's number in the full list, found by the name ListBox1 shows (a filter moves the
+    ''' names), goes to SaveConv. The option index from cbConv goes to the one
     ''' SaveCbConvN field whose number equals the category, so every category keeps its own
     ''' remembered option. Stored values always equal the index read, never a mapped value. Only
     ''' categories 0 to 20 and options 0 to 12 are handled. Anything else, including -1 when nothing
@@ -12,11 +13,11 @@ Partial Public Class ClassConverter
     ''' remembered option lasts until the same category is active again with a different choice.
     ''' </summary>
     Public Sub TimerProcessConv()
-        ' Each category block is a separate If rather than ElseIf, and every test reads
-        ' SelectedIndex again. As long as the index does not change while this runs, only one
-        ' block matches. Adding a category means adding a whole block and a matching SaveCbConv
-        ' field.
-        If frmM.ListBox1.SelectedIndex = 0 Then
+        Dim iConv As Integer = Array.IndexOf(Quantities, frmM.ListBox1.SelectedItem)
+        ' Each category block is a separate If rather than ElseIf. The category's number is read
+        ' once, above, so only one block matches. Adding a category means adding a whole block
+        ' and a matching SaveCbConv field.
+        If iConv = 0 Then
             ' SaveConv is written before the option is checked, so the category is recorded even
             ' when cbConv has no selection or an index above 12.
             frmM.SaveConv = 0
@@ -80,9 +81,9 @@ Partial Public Class ClassConverter
             End If
         End If
 
-        ' Category 1 writes only SaveCbConv1. Example: ListBox1 at 1 and cbConv at 4 give SaveConv
+        ' Category 1 writes only SaveCbConv1. Example: category 1 and cbConv at 4 give SaveConv
         ' 1 and SaveCbConv1 4, while SaveCbConv0 keeps whatever category 0 last stored.
-        If frmM.ListBox1.SelectedIndex = 1 Then
+        If iConv = 1 Then
             frmM.SaveConv = 1
             ' As in category 0, an unmatched option index leaves SaveCbConv1 untouched while
             ' SaveConv is still set to 1.
@@ -146,7 +147,7 @@ Partial Public Class ClassConverter
 
         ' Category 2 pairs with SaveCbConv2. 0 is a real stored option here, not a marker for
         ' nothing chosen, because -1 is never stored.
-        If frmM.ListBox1.SelectedIndex = 2 Then
+        If iConv = 2 Then
             frmM.SaveConv = 2
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -204,7 +205,7 @@ Partial Public Class ClassConverter
 
         ' Category 3 pairs with SaveCbConv3. Switching from category 3 to another and back does
         ' not clear SaveCbConv3, which is what lets the earlier option be restored.
-        If frmM.ListBox1.SelectedIndex = 3 Then
+        If iConv = 3 Then
             frmM.SaveConv = 3
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -262,7 +263,7 @@ Partial Public Class ClassConverter
 
         ' Category 4 pairs with SaveCbConv4. Example: option 12, the highest handled, stores 12,
         ' while option 13 would store nothing.
-        If frmM.ListBox1.SelectedIndex = 4 Then
+        If iConv = 4 Then
             frmM.SaveConv = 4
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -320,7 +321,7 @@ Partial Public Class ClassConverter
 
         ' Category 5 pairs with SaveCbConv5. Option 9 gives SaveConv 5 and SaveCbConv5 9, and the
         ' other twenty SaveCbConv fields are not touched.
-        If frmM.ListBox1.SelectedIndex = 5 Then
+        If iConv = 5 Then
             frmM.SaveConv = 5
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -379,7 +380,7 @@ Partial Public Class ClassConverter
         ' Category 6 pairs with SaveCbConv6. Because this runs repeatedly, a change in the
         ' drop-down is seen on the next run. A change and a change back between two runs is never
         ' seen, and the last value written before leaving the category is the one kept.
-        If frmM.ListBox1.SelectedIndex = 6 Then
+        If iConv = 6 Then
             frmM.SaveConv = 6
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -435,9 +436,9 @@ Partial Public Class ClassConverter
             End If
         End If
 
-        ' Category 7 pairs with SaveCbConv7. Example: ListBox1 at 7 and cbConv at 3 store SaveConv
+        ' Category 7 pairs with SaveCbConv7. Example: category 7 and cbConv at 3 store SaveConv
         ' 7 and SaveCbConv7 3.
-        If frmM.ListBox1.SelectedIndex = 7 Then
+        If iConv = 7 Then
             frmM.SaveConv = 7
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -497,7 +498,7 @@ Partial Public Class ClassConverter
 
         ' Category 8 pairs with SaveCbConv8. The index tested here must keep matching the field
         ' number, since a mismatch would make one category overwrite another's remembered option.
-        If frmM.ListBox1.SelectedIndex = 8 Then
+        If iConv = 8 Then
             frmM.SaveConv = 8
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -555,7 +556,7 @@ Partial Public Class ClassConverter
 
         ' Category 9 pairs with SaveCbConv9. Repeated runs with the same selection write the same
         ' values again, so running this more often changes only how soon updates are seen.
-        If frmM.ListBox1.SelectedIndex = 9 Then
+        If iConv = 9 Then
             frmM.SaveConv = 9
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -615,7 +616,7 @@ Partial Public Class ClassConverter
 
         ' Category 10 pairs with SaveCbConv10. From here the field names carry two digits; for
         ' example, index 10 with option 6 stores SaveCbConv10 6.
-        If frmM.ListBox1.SelectedIndex = 10 Then
+        If iConv = 10 Then
             frmM.SaveConv = 10
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -673,7 +674,7 @@ Partial Public Class ClassConverter
 
         ' Category 11 pairs with SaveCbConv11. Example: option 0 stores SaveCbConv11 0 and
         ' SaveConv 11.
-        If frmM.ListBox1.SelectedIndex = 11 Then
+        If iConv = 11 Then
             frmM.SaveConv = 11
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -731,7 +732,7 @@ Partial Public Class ClassConverter
 
         ' Category 12 pairs with SaveCbConv12. Here the category number and the largest option
         ' number are both 12, so selecting option 12 stores SaveConv 12 and SaveCbConv12 12.
-        If frmM.ListBox1.SelectedIndex = 12 Then
+        If iConv = 12 Then
             frmM.SaveConv = 12
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -789,7 +790,7 @@ Partial Public Class ClassConverter
 
         ' Category 13 pairs with SaveCbConv13. The option range stays 0 to 12 even though the
         ' category index now exceeds it.
-        If frmM.ListBox1.SelectedIndex = 13 Then
+        If iConv = 13 Then
             frmM.SaveConv = 13
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -849,7 +850,7 @@ Partial Public Class ClassConverter
 
         ' Category 14 pairs with SaveCbConv14. Example: option 2 gives SaveConv 14 and
         ' SaveCbConv14 2.
-        If frmM.ListBox1.SelectedIndex = 14 Then
+        If iConv = 14 Then
             frmM.SaveConv = 14
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -907,7 +908,7 @@ Partial Public Class ClassConverter
 
         ' Category 15 pairs with SaveCbConv15. As everywhere, an option outside 0 to 12 updates
         ' SaveConv but not this field.
-        If frmM.ListBox1.SelectedIndex = 15 Then
+        If iConv = 15 Then
             frmM.SaveConv = 15
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -965,7 +966,7 @@ Partial Public Class ClassConverter
 
         ' Category 16 pairs with SaveCbConv16. Example: option 11 gives SaveConv 16 and
         ' SaveCbConv16 11.
-        If frmM.ListBox1.SelectedIndex = 16 Then
+        If iConv = 16 Then
             frmM.SaveConv = 16
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -1021,9 +1022,9 @@ Partial Public Class ClassConverter
             End If
         End If
 
-        ' Category 17 pairs with SaveCbConv17. Its stored option changes only while ListBox1 shows
-        ' 17.
-        If frmM.ListBox1.SelectedIndex = 17 Then
+        ' Category 17 pairs with SaveCbConv17. Its stored option changes only while category 17
+        ' is shown.
+        If iConv = 17 Then
             frmM.SaveConv = 17
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -1080,7 +1081,7 @@ Partial Public Class ClassConverter
         End If
 
         ' Category 18 pairs with SaveCbConv18. Example: option 5 stores SaveCbConv18 5.
-        If frmM.ListBox1.SelectedIndex = 18 Then
+        If iConv = 18 Then
             frmM.SaveConv = 18
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -1138,7 +1139,7 @@ Partial Public Class ClassConverter
 
         ' Category 19 pairs with SaveCbConv19. Example: option 1 stores SaveCbConv19 1 and
         ' SaveConv 19.
-        If frmM.ListBox1.SelectedIndex = 19 Then
+        If iConv = 19 Then
             frmM.SaveConv = 19
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций
@@ -1194,9 +1195,9 @@ Partial Public Class ClassConverter
             End If
         End If
 
-        ' Category 20 is the last one handled. A ListBox1 index of 21 or more, or -1 with nothing
+        ' Category 20 is the last one handled. A name not in the list, or -1 with nothing
         ' selected, matches no block, so SaveConv keeps the last category recorded.
-        If frmM.ListBox1.SelectedIndex = 20 Then
+        If iConv = 20 Then
             frmM.SaveConv = 20
             If frmM.cbConv.SelectedIndex = 0 Then
                 '0 функций

@@ -1697,7 +1697,7 @@ Public Class ClassSearch
         If InStr(iSearch, iVal252, CompareMethod.Text) > 0 Then 'тонна на год
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Массовая скорость"
-            frmM.cbConv.SelectedItem = "Грамм в год"
+            frmM.cbConv.SelectedItem = "Тонна в год"
         End If
 
         '---------------------ПЛОСКИЕ ФИГУРЫ--------------------
