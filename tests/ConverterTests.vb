@@ -125,6 +125,7 @@ Public Class ConverterTests
         Dim m = CalcExcess.My.MyProject.Forms.MainForm
         m.Show()
         Application.DoEvents()
+        m.CalcTabs.SelectedTab = m.tabConverter
         m.ListBox1.SelectedItem = "Температура"
         m.cbConv.SelectedItem = "По Цельсию"
         m.Value1.Value = 100
