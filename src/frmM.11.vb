@@ -3,7 +3,7 @@ Partial Public Class frmM
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The picture of each figure and kind, in hundredths of gbPicture's shorter side: P a filled
+    ''' The picture of each figure and kind, in hundredths of the shorter side of PictureGeo's area: P a filled
     ''' polygon, E a filled ellipse (x y width height), L a dashed line, =x the letter x, drawn only
     ''' where x is one of the known values (the last word of a ClassGeometry.Rows data caption).
     ''' </summary>
@@ -25,19 +25,20 @@ Partial Public Class frmM
         "Ромб|Произвольный|P 50 10 80 50 50 90 20 50;L 50 10 50 90;L 20 50 80 50;=a 71 27;=d1 56 70;=d2 35 45"}
 
     ''' <summary>
-    ''' Draws the chosen figure, its outline and the letters of its known values; the art is drawn,
-    ''' there are no picture files.
+    ''' Draws the chosen figure, its outline and the letters of its known values where PictureGeo
+    ''' lies, centred; the art is drawn, there are no picture files. lblPicGeo1…3 name the values.
     ''' </summary>
     Private Sub gbPicture_Paint(sender As Object, e As PaintEventArgs) Handles gbPicture.Paint
         Dim c = ClassGeometry.Row(ListBox2.SelectedItem, cbFormalList.SelectedItem, cbFormalList2.SelectedItem)
         If c Is Nothing Then Exit Sub
         Dim known = c(3).Split(";"c).Select(Function(v) "=" & v.Split(" "c).Last()).ToList()
-        Dim k = Math.Min(gbPicture.Width, gbPicture.Height) / 100.0F
+        Dim k = Math.Min(PictureGeo.Width, PictureGeo.Height) / 100.0F
         Dim dash As New Pen(Color.Gray) With {.DashStyle = DashStyle.Dash}
         Dim fill As New SolidBrush(Color.FromArgb(225, 238, 250))
         Dim centre As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
         Dim font As New Font(gbPicture.Font.FontFamily, 11, FontStyle.Italic)
         e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
+        e.Graphics.TranslateTransform(PictureGeo.Left + (PictureGeo.Width - 100 * k) / 2, PictureGeo.Top + (PictureGeo.Height - 100 * k) / 2)
         For Each item In GeoPictures.First(Function(p) p.StartsWith(c(0) & "|" & c(1) & "|")).Split("|"c)(2).Split(";"c)
             Dim w = item.Split(" "c), n = w.Skip(1).Select(Function(x) CSng(x) * k).ToArray()
             Dim pts = Enumerable.Range(0, n.Length \ 2).Select(Function(i) New PointF(n(2 * i), n(2 * i + 1))).ToArray()

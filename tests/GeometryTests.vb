@@ -91,12 +91,12 @@ Public Class GeometryTests
         Assert.True(f.gbPicture.Visible)
         Assert.False(f.Result12.Visible)
         Assert.Equal("Сторона a", f.lblPicGeo1.Text)
-        Using bmp As New Bitmap(400, 400), g = Graphics.FromImage(bmp)
+        Using bmp As New Bitmap(f.gbPicture.Width, f.gbPicture.Height), g = Graphics.FromImage(bmp)
             g.Clear(Color.White)
-            Raise(f.gbPicture, "Paint", New PaintEventArgs(g, New Rectangle(0, 0, 400, 400)))
-            ' The triangle's centroid, in hundredths of the shorter side, lies inside its fill.
-            Dim k = Math.Min(f.gbPicture.Width, f.gbPicture.Height) / 100.0
-            Assert.Equal(Color.FromArgb(225, 238, 250).ToArgb(), bmp.GetPixel(CInt(43 * k), CInt(62 * k)).ToArgb())
+            Raise(f.gbPicture, "Paint", New PaintEventArgs(g, New Rectangle(Point.Empty, bmp.Size)))
+            ' The figure's fill shows inside the picture's area.
+            Dim r = f.PictureGeo.Bounds
+            Assert.Equal(Color.FromArgb(225, 238, 250).ToArgb(), bmp.GetPixel(r.Left + r.Width \ 2, r.Top + r.Height * 6 \ 10).ToArgb())
         End Using
         Raise(f.lblResGeoName, "Click", EventArgs.Empty)
         Assert.False(f.gbPicture.Visible)
