@@ -6,8 +6,8 @@ Public Class ClassGeometry
 
     ''' <summary>
     ''' Фигура|Вид|Что известно|Исходные данные|Результаты. The first three are the strings that
-    ''' MainForm.5.vb's cmdResultGeo_Click compares, in the order ClassSearch selects kinds by index;
-    ''' data and results are the captions of Value12…Value32 and Result12…Result52, the last word of
+    ''' MainForm.5.vb's cmdResultGeo_Click compares, in the order ClassSearch selects kinds by index
+    ''' (it solves Трапеция and Ромб whatever their kind, so each has one); data and results are the captions of Value12…Value32 and Result12…Result52, the last word of
     ''' a data caption being the letter the picture shows.
     ''' </summary>
     Public Shared ReadOnly Rows() As String = {
