@@ -1773,6 +1773,12 @@ Public Class ClassSearch
 
         '-------------------- ОБЪЕМ----------------------------
 
+        If InStr(iSearch, iVal266, CompareMethod.Text) > 0 Then 'Шар
+            frmM.CalcTabs.SelectedIndex = 2
+            frmM.ListBox2.SelectedItem = "Сфера"
+            frmM.cbFormalList.SelectedIndex = 0
+        End If
+
         If InStr(iSearch, iVal263, CompareMethod.Text) > 0 Then 'Шаровой слой
             frmM.CalcTabs.SelectedIndex = 2
             frmM.ListBox2.SelectedItem = "Сфера"
@@ -1789,12 +1795,6 @@ Public Class ClassSearch
             frmM.CalcTabs.SelectedIndex = 2
             frmM.ListBox2.SelectedItem = "Сфера"
             frmM.cbFormalList.SelectedIndex = 1
-        End If
-
-        If InStr(iSearch, iVal266, CompareMethod.Text) > 0 Then 'Шар
-            frmM.CalcTabs.SelectedIndex = 2
-            frmM.ListBox2.SelectedItem = "Сфера"
-            frmM.cbFormalList.SelectedIndex = 0
         End If
 
         If InStr(iSearch, iVal267, CompareMethod.Text) > 0 Then 'Куб
