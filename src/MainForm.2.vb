@@ -251,7 +251,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub txtResult_KeyPress_1(sender As Object, e As KeyPressEventArgs) Handles txtResult.KeyPress
-        txtResult.Text = Replace(txtResult.Text, ",", ".")
+        txtResult.Text = txtResult.Text.Replace(",", ".")
         txtResult.MaxLength = Convert.ToInt32(frmOptions.NumericUpDown1.Value)
 
         Dim m As Boolean = False
