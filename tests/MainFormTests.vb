@@ -48,22 +48,8 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub BugReportMenuOpensTheBugReportPage()
-        ' Mono first runs a program found under the address itself, so a script there stands in for the browser.
-        Dim d = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        Dim page = d & "/http:/calcexcess.example/support/bug-report-ru.html"
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(page))
-        IO.File.WriteAllText(page, "#!/bin/sh" & vbLf & "touch " & d & "/opened" & vbLf)
-        Process.Start("chmod", "+x " & page).WaitForExit()
         Dim f = Shown()
-        Dim cwd = Environment.CurrentDirectory
-        Environment.CurrentDirectory = d
-        f.BugReportToolStripMenuItem.PerformClick()
-        Environment.CurrentDirectory = cwd
-        For i = 1 To 50
-            If IO.File.Exists(d & "/opened") Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.True(IO.File.Exists(d & "/opened"))
+        Assert.Equal("http://calcexcess.example/support/bug-report-ru.html", Opened(AddressOf f.BugReportToolStripMenuItem.PerformClick))
         Closed(f)
     End Sub
 End Class
