@@ -557,7 +557,7 @@ Partial Public Class ClassCredit
             Next vr
 
             'Новые результаты
-            frmM.lvsResult.Items(0).SubItems(1).Text = (Val(frmM.lblCreditSumAll.Text) - OneCom).ToString & " " & frmM.lblCreditVal1.Text
+            frmM.lvsResult.Items(0).SubItems(1).Text = (CDbl(frmM.lblCreditSumAll.Text) - OneCom).ToString & " " & frmM.lblCreditVal1.Text
             ' Row 0 of the summary list is overwritten in place: column 2 gets the amount
             ' borrowed, column 3 the pure interest and column 4 the total regular fee, each
             ' followed by the currency sign. SubItems(n) indexes existing cells, so that row must
@@ -1135,7 +1135,7 @@ Partial Public Class ClassCredit
             Next vr
 
             'Новые результаты
-            frmM.lvsResult.Items(0).SubItems(1).Text = (Val(frmM.lblCreditSumAll.Text) - OneCom).ToString & " " & frmM.lblCreditVal1.Text
+            frmM.lvsResult.Items(0).SubItems(1).Text = (CDbl(frmM.lblCreditSumAll.Text) - OneCom).ToString & " " & frmM.lblCreditVal1.Text
             frmM.lvsResult.Items(0).SubItems(2).Text = CreditSum.ToString & " " & frmM.lblCreditVal1.Text
             frmM.lvsResult.Items(0).SubItems(3).Text = frmM.lblCreditPercentOnly.Text.ToString & " " & frmM.lblCreditVal1.Text
             frmM.lvsResult.Items(0).SubItems(4).Text = RegCom.ToString & " " & frmM.lblCreditVal1.Text
@@ -1885,7 +1885,7 @@ Partial Public Class ClassCredit
             Next vr
 
             'Новые результаты
-            frmM.lvsResult.Items(0).SubItems(1).Text = (Val(frmM.lblCreditSumAll.Text) - OneCom).ToString & " " & frmM.lblCreditVal1.Text
+            frmM.lvsResult.Items(0).SubItems(1).Text = (CDbl(frmM.lblCreditSumAll.Text) - OneCom).ToString & " " & frmM.lblCreditVal1.Text
             frmM.lvsResult.Items(0).SubItems(2).Text = CreditSum.ToString & " " & frmM.lblCreditVal1.Text
             frmM.lvsResult.Items(0).SubItems(3).Text = frmM.lblCreditPercentOnly.Text.ToString & " " & frmM.lblCreditVal1.Text
             frmM.lvsResult.Items(0).SubItems(4).Text = RegCom.ToString & " " & frmM.lblCreditVal1.Text
@@ -1893,7 +1893,7 @@ Partial Public Class ClassCredit
             ' Runs after the summary row is already written. When interest exceeds VPL, the
             ' warning quotes lblCreditOnePaid, which is VPL plus the fee share, as the minimum,
             ' and EraseOnErr follows.
-            If Val(frmM.lblCreditPercentOnly.Text) > VPL Then
+            If CDbl(frmM.lblCreditPercentOnly.Text) > VPL Then
                 MsgBox("Минимальная сумма ежемесячной платы должна быть более чем " & frmM.lblCreditOnePaid.Text & " " & frmM.lblCreditVal1.Text, MsgBoxStyle.Exclamation, "Предупреждение")
                 EraseOnErr()
             End If

@@ -132,106 +132,108 @@ Partial Public Class ClassFinance
         ' Every node is tested against all codes with no early exit. The codes are distinct, so at
         ' most one branch matches. If the same code appears twice, the later node wins.
         For i As Integer = 0 To ValuteXmlNode.Count - 1
-            ' Fields are read by position: child 0 must be the numeric code and child 4 the rate
-            ' text. A node with fewer than five children throws here.
+            ' Fields are read by position: child 0 must be the numeric code, child 2 the nominal
+            ' and child 4 the rate text, the roubles for that nominal (e.g. 100 yen), so the rate of
+            ' one unit is their quotient. A node with fewer than five children throws here. The
+            ' string-to-Double conversion is implicit, which parses with the current culture's
+            ' decimal separator. Text that does not parse throws InvalidCastException, and fields
+            ' set earlier in the loop keep their new values.
+            Dim Rate As Double = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim / ValuteXmlNode(i).ChildNodes.Item(2).InnerText.Trim
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "036" Then
-                ' The string-to-Double assignment relies on implicit conversion, which parses with
-                ' the current culture's decimal separator. Text that does not parse throws
-                ' InvalidCastException, and fields set earlier in the loop keep their new values.
-                vAUD = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vAUD = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "944" Then
-                vAZN = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vAZN = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "051" Then
-                vAMD = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vAMD = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "974" Then
-                vBYR = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vBYR = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "975" Then
-                vBGN = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vBGN = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "986" Then
-                vBRL = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vBRL = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "348" Then
-                vHUF = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vHUF = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "410" Then
-                vKRW = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vKRW = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "208" Then
-                vDKK = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vDKK = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "840" Then
-                vUSD = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vUSD = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "978" Then
-                vEUR = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vEUR = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "356" Then
-                vINR = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vINR = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "398" Then
-                vKZT = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vKZT = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "124" Then
-                vCAD = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vCAD = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "417" Then
-                vKGS = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vKGS = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "156" Then
-                vCNY = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vCNY = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "498" Then
-                vMDL = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vMDL = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "934" Then
-                vTMT = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vTMT = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "578" Then
-                vNOK = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vNOK = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "985" Then
-                vPLN = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vPLN = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "946" Then
-                vRON = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vRON = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "702" Then
-                vSGD = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vSGD = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "972" Then
-                vTJS = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vTJS = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "949" Then
-                vTRY = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vTRY = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "860" Then
-                vUZS = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vUZS = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "980" Then
-                vUAH = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vUAH = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "826" Then
-                vGBP = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vGBP = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "203" Then
-                vCZK = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vCZK = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "752" Then
-                vSEK = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vSEK = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "756" Then
-                vCHF = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vCHF = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "710" Then
-                vZAR = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vZAR = Rate
             End If
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "392" Then
-                vJPY = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim
+                vJPY = Rate
             End If
         Next
     End Sub

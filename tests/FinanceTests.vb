@@ -62,23 +62,37 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
-    Public Sub CurrencyAmountIsConvertedIntoEachRowAndEraseZeroesThem()
+    Public Sub EnterConvertsTheAmountAtTheRatesOfTheChosenDateIntoEachRowAndEraseZeroesThem()
         Dim f = OnFinance(0)
-        Dim c As New CalcExcess.ClassFinance With {.vUSD = 75.5, .vEUR = 90.25, .vJPY = 0.5}
-        f.nudValuteRound = 2
+        f.dtpValuteDate.Value = New Date(2016, 2, 2)
         f.txtValValute.Text = "100"
         f.cbValute.SelectedItem = "Доллар США"
+        f.nudValuteRound = 4
         Assert.Equal("USD", f.lblCheckValute.Text)
-        c.ValuteConv()
+        Dim enter = Sub() GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.txtValValute, {New KeyEventArgs(Keys.Enter)})
+        enter()
+        Assert.Equal("Перевод валюты Доллар США произведен успешно.", f.lblStatusBar.Text)
         Assert.Equal("100", f.lvValuteConv.Items(9).SubItems(1).Text)
-        Assert.Equal(Math.Round(100 * 75.5 / 90.25, 2).ToString, f.lvValuteConv.Items(10).SubItems(1).Text)
-        Assert.Equal("15100", f.lvValuteConv.Items(31).SubItems(1).Text)
+        Assert.Equal(Math.Round(100 * 77.9023 / 84.641, 4).ToString, f.lvValuteConv.Items(10).SubItems(1).Text)
+        Assert.Equal(Math.Round(100 * 77.9023 / 0.64411, 4).ToString, f.lvValuteConv.Items(31).SubItems(1).Text)
         f.cbValute.SelectedIndex = 0
-        c.ValuteConv()
-        Assert.Equal(Math.Round(100 / 75.5, 2).ToString, f.lvValuteConv.Items(9).SubItems(1).Text)
+        enter()
+        Assert.Equal(Math.Round(100 / 77.9023, 4).ToString, f.lvValuteConv.Items(9).SubItems(1).Text)
         f.btnErase.PerformClick()
         Assert.Equal("0", f.txtValValute.Text)
         Assert.All(f.lvValuteConv.Items.Cast(Of ListViewItem)(), Sub(r) Assert.Equal("0", r.SubItems(1).Text))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub WithTheRatesServerStoppedTheConnectionErrorShows()
+        Dim f = OnFinance(0)
+        f.txtValValute.Text = "100"
+        Dim seen As List(Of String) = Nothing
+        WithoutServer(Sub() seen = Answering(f, Sub() f.btnApply.PerformClick(), Sub(w) w.Close()))
+        Assert.Equal({"Ошибка соединения"}, seen)
+        Assert.Equal("Перевод валюты " & f.cbValute.Text & " произвести не удалось.", f.lblStatusBar.Text)
+        Assert.Equal("0", f.lvValuteConv.Items(10).SubItems(1).Text)
         f.Close()
     End Sub
 
@@ -108,6 +122,7 @@ Public Class FinanceTests
         Assert.Equal(12, f.lvCreditDetails.Items.Count)
         Assert.Equal(1000.ToString("F2"), f.lvCreditDetails.Items(0).SubItems(4).Text)
         Assert.Equal((106618.55).ToString, f.lblCreditSumAll.Text)
+        Assert.Equal((106618.55).ToString & " ₽", f.lvsResult.Items(0).SubItems(1).Text)
         Assert.Equal((6618.55).ToString, f.lblCreditPercentOnly.Text)
         Assert.True(f.lblCreditEffect.Visible)
         Assert.Equal("Расчет кредита завершен. Детализация платежей произведена успешно.", f.lblStatusBar.Text)
@@ -192,6 +207,8 @@ Public Class FinanceTests
     <Fact>
     Public Sub FinanceChoicesComeBackAfterARestartWhenKept()
         Dim f = OnFinance(0)
+        f.cbSaveFinance = True
+        f.cbSaveValute = True
         f.cbValute.SelectedIndex = 32
         Wait(1.2)
         f.lbFinance.SelectedIndex = 1
