@@ -2,8 +2,8 @@ Partial Public Class ClassFinance
     ''' <summary>
     ''' Each currency has three fields: a v field for the rate, an n field for the list name and a c
     ''' field for the code. Adding a currency means a field of each kind plus a branch in all three
-    ''' methods and a rate in ValuteConv. A v field stays 0 until GetCurValute finds its code, and keeps its last value if a
-    ''' later response lacks that code.
+    ''' methods and a rate in ValuteConv. A v field stays 0 until GetCurValute finds its code, and
+    ''' keeps its last value if a later response lacks that code.
     ''' </summary>
     Public vAUD As Double
     Public vAZN As Double
