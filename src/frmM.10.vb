@@ -1,10 +1,6 @@
 Partial Public Class frmM
     Inherits System.Windows.Forms.Form
 
-    Private Sub ValueConv_KeyDown(sender As Object, e As KeyEventArgs) Handles ValueConv.KeyDown
-        ' Enter converts, as it applies in the geometry inputs.
-        Value12_KeyDown(sender, e)
-    End Sub
     Private Sub ValueConv_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ValueConv.KeyPress
         ' Digits, backspace, one decimal point (typed as a point or a comma) and a minus only at the
         ' start of a number that has none.

@@ -6,14 +6,6 @@ Partial Public Class frmM
         cOptions.OptFinApply()
     End Sub
 
-    ' Enter в поле суммы валюты переводит её
-    Private Sub txtValValute_KeyDown(sender As Object, e As KeyEventArgs) Handles txtValValute.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            e.SuppressKeyPress = True
-            btnApply.PerformClick()
-        End If
-    End Sub
-
     ''' <summary>
     ''' Lets through digits, backspace and one decimal separator of the current culture (sep), the
     ''' one the conversion and the credit calculation read.

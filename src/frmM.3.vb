@@ -113,7 +113,7 @@ Partial Public Class frmM
     Private Sub cbFormalList2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbFormalList2.SelectedIndexChanged
         cGepmetry.Formula2Geo()
     End Sub
-    Private Sub Value12_KeyDown(sender As Object, e As KeyEventArgs) Handles Value12.KeyDown
+    Private Sub Value12_KeyDown(sender As Object, e As KeyEventArgs) Handles Value12.KeyDown, ValueConv.KeyDown, txtResultString.KeyDown, txtValValute.KeyDown
         ' Enter triggers apply. SuppressKeyPress stops the key from reaching the text box.
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True

@@ -23,10 +23,6 @@ Partial Public Class frmM
     Private Sub mnuResult_Click(sender As Object, e As EventArgs) Handles mnuResult.Click
         btnApply.PerformClick()
     End Sub
-    ' Enter calculates through btnApply, as in the geometry's inputs.
-    Private Sub txtResultString_KeyDown(sender As Object, e As KeyEventArgs) Handles txtResultString.KeyDown
-        Value12_KeyDown(sender, e)
-    End Sub
     ' Only what the expression buttons type passes: digits, the point, the operators, brackets,
     ' " Mod " and Backspace.
     Private Sub txtResultString_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtResultString.KeyPress

@@ -134,7 +134,7 @@ Public Class CalculatorTests
         row.Selected = True
         Assert.Equal("(2+3)*4", f.txtResultString.Text)
         ' Enter in the line calculates; the gray label keeps the expression and gives it back.
-        Raise(f, "txtResultString_KeyDown", New KeyEventArgs(Keys.Enter))
+        Raise(f, "Value12_KeyDown", New KeyEventArgs(Keys.Enter))
         Assert.Equal("20", f.txtResultString.Text)
         Assert.Equal(2, f.lvCalcString.Items.Count)
         Raise(f, "lblResFormula_Click", EventArgs.Empty)

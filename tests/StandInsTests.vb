@@ -53,7 +53,7 @@ Public Class StandInsTests
         f.dtpValuteDate.Value = #2/2/2016#
         finance.GetCurValute()
         Assert.Equal(77.9023, finance.vUSD)
-        Assert.Equal(64.411, finance.vJPY)
+        Assert.Equal(0.64411, finance.vJPY)
         f.dtpValuteDate.Value = #2/29/2016 3:15:00 PM#
         finance.GetCurValute()
         Assert.Equal(77.9023, finance.vUSD)
