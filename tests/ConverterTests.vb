@@ -122,9 +122,7 @@ Public Class ConverterTests
 
     <Fact>
     Public Sub OlderWindowConvertsTemperatureAndErases()
-        Dim m = CalcExcess.My.MyProject.Forms.MainForm
-        m.Show()
-        Application.DoEvents()
+        Dim m = MainFormTests.Shown()
         m.CalcTabs.SelectedTab = m.tabConverter
         m.ListBox1.SelectedItem = "Температура"
         m.cbConv.SelectedItem = "По Цельсию"
@@ -134,6 +132,6 @@ Public Class ConverterTests
         Assert.Equal("373.15", m.Result2.Text)
         m.cmdEraseConv.PerformClick()
         Assert.Equal("", m.Result2.Text)
-        m.Close()
+        MainFormTests.Closed(m)
     End Sub
 End Class

@@ -22,8 +22,7 @@ Public Class GeometryTests
 
     ''' <summary>MainForm shown on its Geometry tab.</summary>
     Private Shared Function ShownOld() As MainForm
-        Dim m = CalcExcess.My.MyProject.Forms.MainForm
-        m.Show()
+        Dim m = MainFormTests.Shown()
         m.CalcTabs.SelectedIndex = 1
         Application.DoEvents()
         Return m
@@ -138,7 +137,7 @@ Public Class GeometryTests
         Assert.Equal("6", m.Result12.Text)
         m.cmdEraseGeo.PerformClick()
         Assert.Equal("0:     ", State(m))
-        m.Close()
+        MainFormTests.Closed(m)
     End Sub
 
     ''' <summary>
@@ -158,6 +157,6 @@ Public Class GeometryTests
             Assert.Equal(r & " " & State(m), r & " " & State(f))
         Next
         f.Close()
-        m.Close()
+        MainFormTests.Closed(m)
     End Sub
 End Class

@@ -7,7 +7,7 @@ Public Class MainFormTests
         IO.File.Copy(IO.Path.GetDirectoryName(GetType(CalcExcess.MainForm).Assembly.Location) & "/Data/options.txt", Data & "/options.txt", True)
     End Sub
 
-    Private Shared Function Shown() As CalcExcess.MainForm
+    Friend Shared Function Shown() As CalcExcess.MainForm
         DefaultOptions()
         Dim f = CalcExcess.My.MyProject.Forms.MainForm
         f.Show()
@@ -15,7 +15,7 @@ Public Class MainFormTests
         Return f
     End Function
 
-    Private Shared Sub Closed(f As CalcExcess.MainForm)
+    Friend Shared Sub Closed(f As CalcExcess.MainForm)
         f.Close()
         DefaultOptions()
     End Sub

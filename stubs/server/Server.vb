@@ -32,9 +32,14 @@ Module Server
                 context.Response.StatusCode = 400
                 body = Encoding.UTF8.GetBytes("Error in parameters")
             End Try
-            context.Response.ContentLength64 = body.Length
-            context.Response.OutputStream.Write(body, 0, body.Length)
-            context.Response.Close()
+            ' A client that gave up before the answer (a window closed during a download) must not
+            ' stop the server for the next ones.
+            Try
+                context.Response.ContentLength64 = body.Length
+                context.Response.OutputStream.Write(body, 0, body.Length)
+                context.Response.Close()
+            Catch ex As Exception
+            End Try
         Loop
     End Sub
 
