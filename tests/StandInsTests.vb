@@ -64,12 +64,6 @@ Public Class StandInsTests
     End Sub
 
     <Fact>
-    Public Sub RatesOfAMalformedDateAreAnErrorAnswer()
-        Dim ex = Assert.Throws(Of WebException)(Function() New WebClient().DownloadString("http://www.cbr.ru/scripts/XML_daily.asp?date_req=31.02.2016"))
-        Assert.Equal(HttpStatusCode.BadRequest, CType(ex.Response, HttpWebResponse).StatusCode)
-    End Sub
-
-    <Fact>
     Public Sub CheckUpdateShowsTheServersVersionInformationAndDate()
         Dim c As New CalcExcess.CheckUpdate
         c.Show()
