@@ -47,8 +47,6 @@ Partial Public Class MainForm
         Result3.TextChanged, Result4.TextChanged, Result5.TextChanged, Result6.TextChanged, Result7.TextChanged,
         Result8.TextChanged, Result9.TextChanged, Result10.TextChanged
         ' Math.Round's text may hold the culture's comma; Val and the captions' style want a point.
-        ' Under Mono, writing "" back would raise this event again without end, so only a comma is
-        ' replaced.
-        If InStr(sender.Text, ",") <> 0 Then sender.Text = Replace(sender.Text, ",", ".")
+        sender.Text = sender.Text.Replace(",", ".")
     End Sub
 End Class

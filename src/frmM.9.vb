@@ -29,10 +29,9 @@ Partial Public Class frmM
         If InStr("0123456789.+-*/\^() Mod", e.KeyChar) = 0 And e.KeyChar <> vbBack Then e.Handled = True
     End Sub
     ' A comma, as constants and results in the Russian culture are written, becomes the point
-    ' that Visual Basic reads; the length limit is the one numbersString keeps. Under Mono,
-    ' writing "" back here would raise this event again without end, so only a comma is replaced.
+    ' that Visual Basic reads; the length limit is the one numbersString keeps.
     Private Sub txtResultString_TextChanged(sender As Object, e As EventArgs) Handles txtResultString.TextChanged
-        If InStr(txtResultString.Text, ",") <> 0 Then txtResultString.Text = Replace(txtResultString.Text, ",", ".")
+        txtResultString.Text = txtResultString.Text.Replace(",", ".")
         txtResultString.MaxLength = nudStringCalcLimit
     End Sub
     ' The expression under the result goes back into the line.
