@@ -343,6 +343,8 @@ Partial Public Class frmM
     End Sub
     Private Sub btnOptions_Click(sender As Object, e As EventArgs) Handles btnOptions.Click
         frmOptions.ShowDialog()
+        ' Mono 6.8 ends ShowDialog when the dialog hides itself but leaves its owner disabled.
+        Me.Enabled = True
     End Sub
     Private Sub btnHelp_Click(sender As Object, e As EventArgs) Handles btnHelp.Click
         System.Diagnostics.Process.Start("http://calcexcess.example/help.html")

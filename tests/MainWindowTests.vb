@@ -55,6 +55,19 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub AfterTheToolbarsOptionsDialogTheMainWindowWorks()
+        Dim f = Started()
+        Dim o = CalcExcess.My.MyProject.Forms.frmOptions
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub() If o.Visible Then o.OK_Button.PerformClick()
+        t.Start()
+        f.btnOptions.PerformClick()
+        t.Dispose()
+        Assert.True(f.Enabled)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub LicenceWindowOpensFromTheHelpMenuAndCloses()
         Dim f = Started()
         f.LicenseToolStripMenuItem.PerformClick()
