@@ -1646,30 +1646,6 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Тонна в сутки"
         End If
 
-        If InStr(iSearch, iVal244, CompareMethod.Text) > 0 Then 'килограмм на секунду
-            frmM.CalcTabs.SelectedIndex = 1
-            frmM.ListBox1.SelectedItem = "Массовая скорость"
-            frmM.cbConv.SelectedItem = "Килограмм в секунду"
-        End If
-
-        If InStr(iSearch, iVal245, CompareMethod.Text) > 0 Then 'килограмм на минуту
-            frmM.CalcTabs.SelectedIndex = 1
-            frmM.ListBox1.SelectedItem = "Массовая скорость"
-            frmM.cbConv.SelectedItem = "Килограмм в минуту"
-        End If
-
-        If InStr(iSearch, iVal246, CompareMethod.Text) > 0 Then 'килограмм на час
-            frmM.CalcTabs.SelectedIndex = 1
-            frmM.ListBox1.SelectedItem = "Массовая скорость"
-            frmM.cbConv.SelectedItem = "Килограмм в час"
-        End If
-
-        If InStr(iSearch, iVal247, CompareMethod.Text) > 0 Then 'килограмм на сутки
-            frmM.CalcTabs.SelectedIndex = 1
-            frmM.ListBox1.SelectedItem = "Массовая скорость"
-            frmM.cbConv.SelectedItem = "Килограмм в сутки"
-        End If
-
         If InStr(iSearch, iVal248, CompareMethod.Text) > 0 Then 'грамм на секунду
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Массовая скорость"
@@ -1692,6 +1668,30 @@ Public Class ClassSearch
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Массовая скорость"
             frmM.cbConv.SelectedItem = "Грамм в сутки"
+        End If
+
+        If InStr(iSearch, iVal244, CompareMethod.Text) > 0 Then 'килограмм на секунду
+            frmM.CalcTabs.SelectedIndex = 1
+            frmM.ListBox1.SelectedItem = "Массовая скорость"
+            frmM.cbConv.SelectedItem = "Килограмм в секунду"
+        End If
+
+        If InStr(iSearch, iVal245, CompareMethod.Text) > 0 Then 'килограмм на минуту
+            frmM.CalcTabs.SelectedIndex = 1
+            frmM.ListBox1.SelectedItem = "Массовая скорость"
+            frmM.cbConv.SelectedItem = "Килограмм в минуту"
+        End If
+
+        If InStr(iSearch, iVal246, CompareMethod.Text) > 0 Then 'килограмм на час
+            frmM.CalcTabs.SelectedIndex = 1
+            frmM.ListBox1.SelectedItem = "Массовая скорость"
+            frmM.cbConv.SelectedItem = "Килограмм в час"
+        End If
+
+        If InStr(iSearch, iVal247, CompareMethod.Text) > 0 Then 'килограмм на сутки
+            frmM.CalcTabs.SelectedIndex = 1
+            frmM.ListBox1.SelectedItem = "Массовая скорость"
+            frmM.cbConv.SelectedItem = "Килограмм в сутки"
         End If
 
         If InStr(iSearch, iVal252, CompareMethod.Text) > 0 Then 'тонна на год

@@ -87,6 +87,9 @@ Public Class ConverterTests
         f.txtSearch.Text = "тоннавгод"
         f.btnSearch.PerformClick()
         Assert.Equal("Тонна в год", f.cbConv.SelectedItem)
+        f.txtSearch.Text = "килограммвсекунду"
+        f.btnSearch.PerformClick()
+        Assert.Equal("Килограмм в секунду", f.cbConv.SelectedItem)
         f.Close()
     End Sub
 
