@@ -68,6 +68,19 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub AutostartOptionWritesTheRunValueAndUntickedTakesItAway()
+        Dim o = CalcExcess.My.MyProject.Forms.frmOptions
+        o.Show()
+        Dim name = IO.Path.GetFileName(Application.ExecutablePath)
+        Dim run = Function() Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+        o.cbAutostart.Checked = True
+        Assert.Equal(Application.ExecutablePath, run().GetValue(name))
+        o.cbAutostart.Checked = False
+        Assert.Null(run().GetValue(name))
+        o.Cancel_Button.PerformClick()
+    End Sub
+
+    <Fact>
     Public Sub LicenceWindowOpensFromTheHelpMenuAndCloses()
         Dim f = Started()
         f.LicenseToolStripMenuItem.PerformClick()
