@@ -4,6 +4,7 @@ Imports System.Reflection
 ''' <summary>What the tests of the stand-ins' jobs share (stubs/env has started the server stand-in).</summary>
 Module StandIns
     Public Const BrowserLog = "/tmp/calcexcess-browser.log"
+    Public Const InstallerLog = "/tmp/calcexcess-installer.log"
 
     ''' <summary>Runs the action as if the server stand-in were stopped: every request goes to a closed port.</summary>
     Sub WithoutServer(action As Action)
@@ -36,10 +37,15 @@ Module StandIns
 
     ''' <summary>The address the browser stand-in was asked to open by the action.</summary>
     Function Opened(action As Action) As String
-        IO.File.Delete(BrowserLog)
+        Return Logged(BrowserLog, action)
+    End Function
+
+    ''' <summary>What a stand-in wrote to its log while the action ran.</summary>
+    Function Logged(log As String, action As Action) As String
+        IO.File.Delete(log)
         action()
-        WaitFor(Function() IO.File.Exists(BrowserLog) AndAlso New IO.FileInfo(BrowserLog).Length > 0)
-        Return IO.File.ReadAllText(BrowserLog).Trim()
+        WaitFor(Function() IO.File.Exists(log) AndAlso New IO.FileInfo(log).Length > 0)
+        Return IO.File.ReadAllText(log).Trim()
     End Function
 End Module
 
@@ -72,6 +78,8 @@ Public Class StandInsTests
         Assert.Equal("от 15.03.2016", c.lblDate.Text)
         Assert.StartsWith("Добавлены курсы валют на любую дату" + vbNewLine + "-  Исправлены ошибки", c.txtInfoUpdate.Text)
         Assert.Equal("Установить обновление - 1.9.0", c.cmdDownload.Text)
+        Assert.EndsWith("CalcExcess-upd.exe", Logged(InstallerLog, AddressOf c.cmdDownload.PerformClick))
+        Assert.StartsWith("Сейчас CalcExcess пытается загрузить обновление", c.txtInfoUpdate.Text)
         c.Close()
     End Sub
 

@@ -43,14 +43,15 @@ Public Class StartPageTests
     End Sub
 
     <Fact>
-    Public Sub DownloadFillsTheBarAndEndsInTheProgramsMessage()
+    Public Sub DownloadFillsTheBarAndStartsTheInstaller()
         Dim f = StartPage()
-        ClickOn(f.btnDownload)
-        Assert.True(f.pbarDownload.Visible)
-        WaitFor(Function() Not f.Timer2.Enabled)
+        Dim installer = Logged(InstallerLog, Sub()
+                                                 ClickOn(f.btnDownload)
+                                                 Assert.True(f.pbarDownload.Visible)
+                                             End Sub)
         Assert.False(f.pbarDownload.Visible)
-        Assert.Equal("Вы отменили установку, либо произошла ошибка.", f.txtDescription.Text)
-        Assert.True(IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "/CalcExcess/CalcExcess-upd.exe"))
+        Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "/CalcExcess/CalcExcess-upd.exe", installer)
+        Assert.StartsWith("Сейчас CalcExcess пытается загрузить обновление", f.txtDescription.Text)
         f.Close()
     End Sub
 

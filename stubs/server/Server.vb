@@ -4,7 +4,8 @@
 '   format the rates of that date from stubs/rates.csv, those of the latest earlier date where it has
 '   none, and an error (400) for a date it cannot read or one before the table's first;
 ' - updates.example, the update server: serves the files below stubs/updates.example by their path
-'   (404 where there is none), less the lines of a .txt file that start with "#": those are notes.
+'   (404 where there is none), less the lines of a .txt file that start with "#": those are notes,
+'   and /updates/CalcExcess-upd.exe, the installer's stand-in (stubs/installer) built beside this.
 Imports System.Globalization
 Imports System.IO
 Imports System.Net
@@ -45,6 +46,7 @@ Module Server
 
     Function Answer(request As HttpListenerRequest) As Byte()
         If request.Url.AbsolutePath = "/scripts/XML_daily.asp" Then Return Encoding.UTF8.GetBytes(Rates(request.QueryString("date_req")))
+        If request.Url.AbsolutePath = "/updates/CalcExcess-upd.exe" Then Return IO.File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CalcExcess-upd.exe"))
         Dim file = Path.Combine(stubs, request.Url.Host + request.Url.AbsolutePath)
         If file.EndsWith(".txt") Then Return Encoding.UTF8.GetBytes(String.Join(vbLf, Lines(file)))
         Return IO.File.ReadAllBytes(file)
