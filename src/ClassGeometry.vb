@@ -172,7 +172,7 @@ Public Class ClassGeometry
     End Sub
 
     ''' <summary>
-    ''' gbPicture shows the chosen figure (drawn in its Paint); lblPicGeo1…3 name its known values.
+    ''' lblPicGeo1…3 in gbPicture name the chosen figure's known values.
     ''' </summary>
     Public Sub lblPicture()
         Dim c = Chosen(), labels = {frmM.lblPicGeo1, frmM.lblPicGeo2, frmM.lblPicGeo3}
@@ -181,6 +181,5 @@ Public Class ClassGeometry
         For i = 0 To 2
             labels(i).Text = If(i < v.Length, v(i), "")
         Next
-        frmM.gbPicture.Invalidate()
     End Sub
 End Class

@@ -561,7 +561,7 @@ Partial Public Class frmM
         e.Graphics.DrawRectangle(New Pen(Color.FromArgb(214, 214, 214)), 0, 0, sender.Width - 2, sender.Height - 3)
     End Sub
     Private Sub panelAdvancedCalc_Paint(sender As Object, e As PaintEventArgs) Handles panelAdvancedCalc.Paint, panelCalcA1.Paint, panelCalcA2.Paint, panelCalcStr0.Paint, panelCalcStr1.Paint, panelCalcStr2.Paint, panelStringCalc.Paint, _
-        panelConv.Paint, panelConv1.Paint, panelConv2.Paint, panelGeo1.Paint, panelGeo2.Paint, panelGeoCalc.Paint
+        panelConv.Paint, panelConv1.Paint, panelConv2.Paint, panelGeo1.Paint, panelGeo2.Paint, panelGeoCalc.Paint, gbPicture.Paint
         e.Graphics.SmoothingMode = Drawing.Drawing2D.SmoothingMode.AntiAlias
         ' Fill first, then an outer Gainsboro border and an inner white line one pixel in, which
         ' gives a raised edge.

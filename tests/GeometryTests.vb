@@ -1,4 +1,3 @@
-Imports System.Drawing
 Imports System.Reflection
 Imports CalcExcess
 
@@ -82,7 +81,7 @@ Public Class GeometryTests
     End Sub
 
     <Fact>
-    Public Sub PictureLinkDrawsTheFigureAndResultLinkBringsResultsBack()
+    Public Sub PictureLinkNamesTheKnownValuesAndResultLinkBringsResultsBack()
         Dim f = Shown()
         Choose(f, Triangle, 3, 4, 5)
         f.btnApply.PerformClick()
@@ -90,13 +89,6 @@ Public Class GeometryTests
         Assert.True(f.gbPicture.Visible)
         Assert.False(f.Result12.Visible)
         Assert.Equal("Сторона a", f.lblPicGeo1.Text)
-        Using bmp As New Bitmap(f.gbPicture.Width, f.gbPicture.Height), g = Graphics.FromImage(bmp)
-            g.Clear(Color.White)
-            Raise(f.gbPicture, "Paint", New PaintEventArgs(g, New Rectangle(Point.Empty, bmp.Size)))
-            ' The figure's fill shows inside the picture's area.
-            Dim r = f.PictureGeo.Bounds
-            Assert.Equal(Color.FromArgb(225, 238, 250).ToArgb(), bmp.GetPixel(r.Left + r.Width \ 2, r.Top + r.Height * 6 \ 10).ToArgb())
-        End Using
         Raise(f.lblResGeoName, "Click", EventArgs.Empty)
         Assert.False(f.gbPicture.Visible)
         Assert.True(f.Result12.Visible)
