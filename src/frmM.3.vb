@@ -342,8 +342,10 @@ Partial Public Class frmM
         End If
     End Sub
     Private Sub btnOptions_Click(sender As Object, e As EventArgs) Handles btnOptions.Click
+        ' Mono 6.8's ShowDialog disables every open form, the dialog too when the menu has shown it
+        ' before, and enables none of them again when the dialog hides itself.
+        BeginInvoke(Sub() frmOptions.Enabled = True)
         frmOptions.ShowDialog()
-        ' Mono 6.8 ends ShowDialog when the dialog hides itself but leaves its owner disabled.
         Me.Enabled = True
     End Sub
     Private Sub btnHelp_Click(sender As Object, e As EventArgs) Handles btnHelp.Click

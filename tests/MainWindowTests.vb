@@ -58,11 +58,21 @@ Public Class MainWindowTests
     Public Sub AfterTheToolbarsOptionsDialogTheMainWindowWorks()
         Dim f = Started()
         Dim o = CalcExcess.My.MyProject.Forms.frmOptions
+        f.PreferencesToolStripMenuItem.PerformClick()
+        o.OK_Button.PerformClick()
+        Dim usable As Boolean
         Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub() If o.Visible Then o.OK_Button.PerformClick()
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               usable = o.Enabled
+                               o.OK_Button.PerformClick()
+                               ' Ends the dialog where OK could not.
+                               o.Hide()
+                           End Sub
         t.Start()
         f.btnOptions.PerformClick()
         t.Dispose()
+        Assert.True(usable)
         Assert.True(f.Enabled)
         f.Close()
     End Sub
