@@ -2,6 +2,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TakeTypedNumbers(Value1, Value12, Value22, Value32)
         Try
             Dim sLines() As String = IO.File.ReadAllLines(sPath5 & "/CalcExcess/Data/options.txt", System.Text.Encoding.Default)
             TextBox1.Text = sLines(9)

@@ -215,6 +215,7 @@ Public Class frmCECreditMaster
     End Sub
 
     Private Sub frmCECreditMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TakeTypedNumbers(nudCreditYears, nudCreditMonth)
 
     End Sub
 End Class

@@ -172,6 +172,7 @@ Partial Public Class frmM
     ''' values and the rest keep their defaults.
     ''' </summary>
     Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TakeTypedNumbers(Value12, Value22, Value32, nudCreditPeriod)
         ' Действия, выполняемые при загрузке окна
         lblStatusBar.Text = "CalcExcess загружается. Пожалуйста, подождите..."
         'загрузка сохраненных настроек

@@ -11,6 +11,7 @@ Public Class frmOptions
     End Sub
 
     Private Sub frmOptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TakeTypedNumbers(NumericUpDown1, NumericUpDown2, NumericUpDown3, NumericUpDown4, nudStringCalcLimit, nudStringCalcRound, nudValuteRound)
         Dim sPath As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "")
         Try
             ' Any exception here (missing file, fewer than 71 lines, text that does not convert)

@@ -69,6 +69,20 @@ Public Class GeometryTests
     End Sub
 
     <Fact>
+    Public Sub NumbersTypedIntoTheBoxesCountTheFirstTime()
+        Dim f = Shown()
+        Choose(f, Triangle)
+        Dim boxes = {f.Value12, f.Value22, f.Value32}
+        For i = 0 To 2
+            boxes(i).Focus()
+            boxes(i).Text = CStr(i + 3)
+        Next
+        f.btnApply.PerformClick()
+        Assert.Equal("12: 6 12 36.87 53.13 90", State(f))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub WholeSphereByRadiusShowsOneInputAndGivesAreaVolumeDiameter()
         Dim f = Shown()
         Choose(f, "Сфера|Шар целиком|По радиусу", 2)
