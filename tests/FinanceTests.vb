@@ -25,25 +25,6 @@ Public Class FinanceTests
     End Function
 
     ''' <summary>
-    ''' Runs act; each window that opens meanwhile is handed to answer (which must close it) and
-    ''' its title is returned.
-    ''' </summary>
-    Private Shared Function Answering(f As Form, act As Action, answer As Action(Of Form)) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each w In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot f AndAlso x.Visible).ToList()
-                                   seen.Add(w.Text)
-                                   answer(w)
-                               Next
-                           End Sub
-        t.Start()
-        act()
-        t.Dispose()
-        Return seen
-    End Function
-
-    ''' <summary>
     ''' Enters a credit of sum at 12 % a year over months, of the given type, and clicks Apply.
     ''' </summary>
     Private Shared Sub Calculate(f As CalcExcess.frmM, sum As String, months As Integer, type As Integer)

@@ -61,17 +61,12 @@ Public Class MainWindowTests
         f.PreferencesToolStripMenuItem.PerformClick()
         o.OK_Button.PerformClick()
         Dim usable As Boolean
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               usable = o.Enabled
-                               o.OK_Button.PerformClick()
-                               ' Ends the dialog where OK could not.
-                               o.Hide()
-                           End Sub
-        t.Start()
-        f.btnOptions.PerformClick()
-        t.Dispose()
+        Answering(f, AddressOf f.btnOptions.PerformClick, Sub(w)
+                                                              usable = o.Enabled
+                                                              o.OK_Button.PerformClick()
+                                                              ' Ends the dialog where OK could not.
+                                                              o.Hide()
+                                                          End Sub)
         Assert.True(usable)
         Assert.True(f.Enabled)
         f.Close()

@@ -35,6 +35,25 @@ Module StandIns
         End If
     End Sub
 
+    ''' <summary>
+    ''' Runs act; each window that opens meanwhile is handed to answer (which must close it) and
+    ''' its title is returned.
+    ''' </summary>
+    Function Answering(f As Form, act As Action, answer As Action(Of Form)) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each w In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot f AndAlso x.Visible).ToList()
+                                   seen.Add(w.Text)
+                                   answer(w)
+                               Next
+                           End Sub
+        t.Start()
+        act()
+        t.Dispose()
+        Return seen
+    End Function
+
     ''' <summary>The address the browser stand-in was asked to open by the action.</summary>
     Function Opened(action As Action) As String
         Return Logged(BrowserLog, action)
