@@ -32,6 +32,7 @@ Public Class CheckUpdate
         Dim s As String
         s = file.ReadToEnd
         Dim index As Integer = s.IndexOf("Версия")
+        If index < 0 OrElse s.Length <= index + 13 Then Label5.Text = "Технические проблемы. Попробуйте позже. " : lblDate.Text = "" : Exit Sub
         s = s.Substring(index + 8)
         s = s.Remove(5)
         s = String.Format("{1}", DateTime.Now, "" + s + "")
@@ -124,6 +125,7 @@ Public Class CheckUpdate
             ' Получим дату обновления
             s3 = file3.ReadToEnd
             Dim index3 As Integer = s3.IndexOf("Дата")
+            If index3 < 0 OrElse s3.Length <= index3 + 19 Then lblDate.Text = "" : Exit Sub
             s3 = s3.Substring(index3 + 6)
             ' Удалим ненужные данные
             s3 = s3.Remove(13)
@@ -140,6 +142,7 @@ Public Class CheckUpdate
 
     Private WithEvents wc As New Net.WebClient
     Private Sub wc_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles wc.DownloadFileCompleted
+        If e.Error IsNot Nothing Then Timer2.Enabled = False : txtInfoUpdate.Text = "Ошибка при обновлении" + vbNewLine + e.Error.Message : Exit Sub
         ProgressBar1.Value = 100
     End Sub
 

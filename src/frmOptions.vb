@@ -5,8 +5,9 @@ Public Class frmOptions
     ''' </summary>
     Dim sPath2 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "")
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
-        ' Hiding keeps this instance alive, and Load runs only on the first show. Edits left after
-        ' Cancel are still in the controls when the dialog is shown again.
+        ' Hiding keeps this instance alive, and Load runs only on the first show, so the controls
+        ' (and autostart's Run value) are brought back to the saved options here.
+        frmOptions_Load(sender, e)
         Me.Hide()
     End Sub
 
@@ -290,8 +291,7 @@ Public Class frmOptions
     End Sub
 
     ''' <summary>
-    ''' Writes the default file only. This form's controls and the main window keep their current
-    ''' values until the file is read again.
+    ''' Writes the default file, reads it back into this form's controls and applies them as OK does.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim sPath As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "")
@@ -371,13 +371,15 @@ Public Class frmOptions
         options(69) = "10"
         options(70) = "True"
         IO.File.WriteAllLines(sPath & "/CalcExcess/Data/options.txt", options, System.Text.Encoding.Default)
+        frmOptions_Load(sender, e)
+        OK_Button_Click(sender, e)
         Me.Hide()
 
     End Sub
 
     ''' <summary>
     ''' The Run value is named after the executable's file name, so a renamed executable creates a
-    ''' separate entry. DeleteValue throws if no value with that name exists.
+    ''' separate entry. A value that is already gone is not deleted again.
     ''' </summary>
     Private Sub cbAutostart_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbAutostart.CheckedChanged
         If cbAutostart.Checked = True Then
@@ -385,11 +387,13 @@ Public Class frmOptions
             regKey = My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
             Dim key As String = IO.Path.GetFileName(Application.ExecutablePath)
             regKey.SetValue(key, Application.ExecutablePath)
+            regKey.Close()
         Else
             Dim regKey As Microsoft.Win32.RegistryKey
             regKey = My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
             Dim key As String = IO.Path.GetFileName(Application.ExecutablePath)
-            regKey.DeleteValue(key)
+            regKey.DeleteValue(key, False)
+            regKey.Close()
         End If
     End Sub
 End Class

@@ -74,15 +74,31 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub AutostartOptionWritesTheRunValueAndUntickedTakesItAway()
+        Dim f = Started()
+        f.PreferencesToolStripMenuItem.PerformClick()
         Dim o = CalcExcess.My.MyProject.Forms.frmOptions
-        o.Show()
         Dim name = IO.Path.GetFileName(Application.ExecutablePath)
         Dim run = Function() Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
         o.cbAutostart.Checked = True
         Assert.Equal(Application.ExecutablePath, run().GetValue(name))
         o.cbAutostart.Checked = False
         Assert.Null(run().GetValue(name))
+        ' Cancel takes back what was changed, the Run value too.
+        o.cbAutostart.Checked = True
         o.Cancel_Button.PerformClick()
+        Assert.False(o.cbAutostart.Checked)
+        Assert.Null(run().GetValue(name))
+        ' "По умолчанию" after an OK brings the defaults into the dialog, the Run value and the window.
+        f.PreferencesToolStripMenuItem.PerformClick()
+        o.cbAutostart.Checked = True
+        o.NumericUpDown2.Value = 5
+        o.OK_Button.PerformClick()
+        f.PreferencesToolStripMenuItem.PerformClick()
+        o.Button2.PerformClick()
+        Assert.False(o.cbAutostart.Checked)
+        Assert.Null(run().GetValue(name))
+        Assert.Equal(13, CInt(f.NumericUpDown2))
+        f.Close()
     End Sub
 
     <Fact>
