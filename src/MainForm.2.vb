@@ -4,8 +4,8 @@ Partial Public Class MainForm
     'Обработка нажания кнопок с цифрами
     Private Sub numbers(sender As Object, e As EventArgs) Handles cmd0.Click, cmd1.Click, cmd2.Click, cmd3.Click, cmd4.Click, cmd5.Click, cmd6.Click, cmd7.Click, cmd8.Click, cmd9.Click
         ' The same length limit as the MaxLength set on txtResult, because button clicks bypass
-        ' MaxLength.
-        If Len(txtResult.Text) < frmOptions.NumericUpDown1.Value Then
+        ' MaxLength. A shown value that is about to be replaced does not count against it.
+        If Len(txtResult.Text) < frmOptions.NumericUpDown1.Value Or mode = "r" Then
             ' After an operation or a result, mode is "r", so the first digit replaces the shown
             ' value instead of being appended.
             If mode = "r" Then
@@ -76,7 +76,8 @@ Partial Public Class MainForm
                 lblStatusBar.Text = "Выполнено вычитание"
             Case "\"
                 'без остатка
-                txtResult.Text = Math.Round(v1 \ Val(txtResult.Text), VRound)
+                ' A zero divisor gives what "/" gives, since \ would throw.
+                txtResult.Text = Math.Round(If(Val(txtResult.Text) = 0, v1 / 0, v1 \ Val(txtResult.Text)), VRound)
                 lblStatusBar.Text = "Выполнено целочисленное деление"
             Case "M"
                 'остаток
@@ -143,8 +144,9 @@ Partial Public Class MainForm
                 End If
             Case "5"
                 If frmOptions.CheckBox2.Checked = True Then
-                    Dim Gradus = v1 * (Math.PI / 180)
-                    txtResult.Text = Math.Round(Math.Atan(Gradus), VRound)
+                    ' The angle comes out in radians and is turned into degrees: 1 gives 45.
+                    Dim Gradus = Math.Atan(v1) * (180 / Math.PI)
+                    txtResult.Text = Math.Round(Gradus, VRound)
                     lblStatusBar.Text = "Арктангенс числа. Результат в градусах"
                 Else
                     txtResult.Text = Math.Round(Math.Atan(v1), VRound)
@@ -230,6 +232,11 @@ Partial Public Class MainForm
 
     Private Sub cmdDot_Click_1(sender As Object, e As EventArgs) Handles cmdDot.Click
         'Нажатие кнопки-разделителя
+        ' After an operation or a result the dot starts the new number, as a digit does.
+        If mode = "r" Then
+            txtResult.Text = ""
+            mode = "s"
+        End If
         If txtResult.Text.Contains(".") = False Then
             txtResult.Text += "."
         End If
@@ -253,6 +260,13 @@ Partial Public Class MainForm
     Private Sub txtResult_KeyPress_1(sender As Object, e As KeyPressEventArgs) Handles txtResult.KeyPress
         txtResult.Text = txtResult.Text.Replace(",", ".")
         txtResult.MaxLength = Convert.ToInt32(frmOptions.NumericUpDown1.Value)
+
+        ' After an operation or a result a typed digit or sep starts the new number, as a digit
+        ' button does.
+        If mode = "r" And (Char.IsDigit(e.KeyChar) Or e.KeyChar.ToString() = sep) Then
+            txtResult.Text = ""
+            mode = "s"
+        End If
 
         Dim m As Boolean = False
         ' Digits and Backspace always pass. Any other key is blocked unless it is sep and the text

@@ -601,10 +601,11 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click ' приведение числа к степени e
-        ' Unlike the other function keys, this one changes no key states, so cmdResult keeps
-        ' whatever Enabled value it had.
+        ' Unlike the other function keys, this one disables no keys; it only enables cmdResult,
+        ' so that the stored operation can be computed.
         v1 = Val(txtResult.Text)
         op = "e" : mode = "r" ' сохранение main
+        cmdResult.Enabled = True
     End Sub
 
     Private Sub CheckUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUpdateToolStripMenuItem.Click ' проверка обновления

@@ -30,6 +30,31 @@ Public Class MainFormTests
         f.CalculatorToolStripMenuItem.PerformClick()
         Press(f.cmd1, f.cmd2, f.cmdPlus, f.cmd3, f.cmd0, f.cmdResult)
         Assert.Equal("42", f.txtResult.Text)
+        ' The dot after an operation starts the second operand: 1.5 + .25.
+        Press(f.cmd1, f.cmdDot, f.cmd5, f.cmdPlus, f.cmdDot, f.cmd2, f.cmd5, f.cmdResult)
+        Assert.Equal("1.75", f.txtResult.Text)
+        ' Digits typed after an operation start the second operand too: 12 + 30.
+        Press(f.cmd1, f.cmd2, f.cmdPlus)
+        f.txtResult.SelectionStart = f.txtResult.TextLength
+        For Each c In "30"
+            Dim k As New KeyPressEventArgs(c)
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtResult, {k})
+            If Not k.Handled Then f.txtResult.SelectedText = c
+        Next
+        Press(f.cmdResult)
+        Assert.Equal("42", f.txtResult.Text)
+        ' A first operand or a result at the length limit is still replaced by the next number.
+        Dim o = CalcExcess.My.MyProject.Forms.frmOptions
+        Dim limit = o.NumericUpDown1.Value
+        Try
+            o.NumericUpDown1.Value = 10
+            Press(f.cmd1, f.cmd2, f.cmd3, f.cmd4, f.cmd5, f.cmd6, f.cmd7, f.cmd8, f.cmd9, f.cmd0, f.cmdPlus, f.cmd5, f.cmdResult)
+            Assert.Equal("1234567895", f.txtResult.Text)
+            Press(f.cmd7)
+            Assert.Equal("7", f.txtResult.Text)
+        Finally
+            o.NumericUpDown1.Value = limit
+        End Try
         Closed(f)
     End Sub
 
@@ -41,6 +66,23 @@ Public Class MainFormTests
             Press(f.cmd7, c.Item1, f.cmd2, f.cmdResult)
             Assert.Equal(c.Item2, f.txtResult.Text)
         Next
+        ' e^x after a result, when "=" has switched the result key off.
+        Press(f.Button1, f.cmdResult)
+        Assert.Equal("2.718281828459", f.txtResult.Text)
+        ' Integer division by zero gives what "/" gives.
+        Press(f.cmd7, f.cmdDelen, f.cmd0, f.cmdResult)
+        Dim divided = f.txtResult.Text
+        Press(f.cmd7, f.cmdDelen2, f.cmd0, f.cmdResult)
+        Assert.Equal(divided, f.txtResult.Text)
+        ' In degree mode the arctangent of 1 is 45 degrees.
+        Dim o = CalcExcess.My.MyProject.Forms.frmOptions
+        Try
+            o.CheckBox2.Checked = True
+            Press(f.cmd1, f.cmdAtn, f.cmdResult)
+            Assert.Equal("45", f.txtResult.Text)
+        Finally
+            o.CheckBox2.Checked = False
+        End Try
         f.cmdErase.PerformClick()
         Assert.Equal("", f.txtResult.Text)
         Closed(f)
