@@ -77,9 +77,9 @@ Partial Public Class MainForm
 				ResultName10.Text = ""
 			End If
 			If cbConv.SelectedItem = "По Реомюру" Then
-				' Réaumur and every later scale take 0 as their bound. While one of them is the
-				' source unit, no value below zero can be entered.
-				Value1.Minimum = 0
+				' Réaumur and the later scales take their own absolute zero as the bound, as
+				' Celsius does: -273.15 × 4/5 = -218.52.
+				Value1.Minimum = -218.52D
 				ResultName1.Text = "По Цельсию (C):"
 				ResultName2.Text = "По Фаренгейту (F):"
 				ResultName3.Text = "По Кельвину (K):"
@@ -92,7 +92,9 @@ Partial Public Class MainForm
 				ResultName10.Text = ""
 			End If
 			If cbConv.SelectedItem = "По Дедилю" Then
-				Value1.Minimum = 0
+				' Delisle counts downward, so its absolute zero, 559.725, is a top and not a bottom
+				' bound; below zero are the readings above 100 °C.
+				Value1.Minimum = -Value1.Maximum
 				ResultName1.Text = "По Цельсию (C):"
 				ResultName2.Text = "По Фаренгейту (F):"
 				ResultName3.Text = "По Кельвину (K):"
@@ -105,7 +107,7 @@ Partial Public Class MainForm
 				ResultName10.Text = ""
 			End If
 			If cbConv.SelectedItem = "По Ньютону" Then
-				Value1.Minimum = 0
+				Value1.Minimum = -90.1395D
 				ResultName1.Text = "По Цельсию (C):"
 				ResultName2.Text = "По Фаренгейту (F):"
 				ResultName3.Text = "По Кельвину (K):"
@@ -118,7 +120,7 @@ Partial Public Class MainForm
 				ResultName10.Text = ""
 			End If
 			If cbConv.SelectedItem = "По Рёмеру" Then
-				Value1.Minimum = 0
+				Value1.Minimum = -135.90375D
 				ResultName1.Text = "По Цельсию (C):"
 				ResultName2.Text = "По Фаренгейту (F):"
 				ResultName3.Text = "По Кельвину (K):"
@@ -146,7 +148,7 @@ Partial Public Class MainForm
 				ResultName10.Text = ""
 			End If
 			If cbConv.SelectedItem = "По Гуку" Then
-				Value1.Minimum = 0
+				Value1.Minimum = -113.8125D
 				ResultName1.Text = "По Цельсию (C):"
 				ResultName2.Text = "По Фаренгейту (F):"
 				ResultName3.Text = "По Кельвину (K):"
@@ -161,7 +163,7 @@ Partial Public Class MainForm
 			' Leiden is last in the temperature list, so this block is the list without its final
 			' entry, and Hooke ends in slot 9.
 			If cbConv.SelectedItem = "По Лейдену" Then
-				Value1.Minimum = 0
+				Value1.Minimum = -20.15D
 				ResultName1.Text = "По Цельсию (C):"
 				ResultName2.Text = "По Фаренгейту (F):"
 				ResultName3.Text = "По Кельвину (K):"
@@ -1692,8 +1694,12 @@ Partial Public Class MainForm
 
 		' Acceleration has seven units: kilometre, metre, millimetre, mile, foot and inch per
 		' second squared, and the gal. That gives six targets, so each block writes ResultName1 to
-		' ResultName6 only.
+		' ResultName6 only, and the four captions left over are cleared here for every unit.
 		If ListBox1.SelectedItem = "Ускорение" Then
+			ResultName7.Text = ""
+			ResultName8.Text = ""
+			ResultName9.Text = ""
+			ResultName10.Text = ""
 			If cbConv.SelectedItem = "Километр/сек. в кв." Then
 				Value1.Minimum = 0
 				ResultName1.Text = "Метр/сек. в кв.:"

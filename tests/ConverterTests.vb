@@ -135,6 +135,24 @@ Public Class ConverterTests
         Assert.Equal("373.15", m.Result2.Text)
         m.cmdEraseConv.PerformClick()
         Assert.Equal("", m.Result2.Text)
+        ' Each scale takes readings down to its absolute zero, 0 K in the third box.
+        For Each unit In {"По Реомюру", "По Ньютону", "По Рёмеру", "По Гуку", "По Лейдену"}
+            m.cbConv.SelectedItem = unit
+            m.Value1.Value = m.Value1.Minimum
+            m.cmdResultConv.PerformClick()
+            Assert.Equal("По Кельвину (K):", m.ResultName3.Text)
+            Assert.Equal("0", m.Result3.Text)
+        Next
+        ' Below-zero Delisle readings are above 100 °C.
+        m.cbConv.SelectedItem = "По Дедилю"
+        m.Value1.Value = -150
+        m.cmdResultConv.PerformClick()
+        Assert.Equal("200", m.Result1.Text)
+        ' Acceleration after a quantity with ten targets shows no stale captions.
+        m.ListBox1.SelectedItem = "Плотность"
+        m.ListBox1.SelectedItem = "Ускорение"
+        Assert.Equal("Гал:", m.ResultName6.Text)
+        Assert.Equal({"", "", "", ""}, {m.ResultName7.Text, m.ResultName8.Text, m.ResultName9.Text, m.ResultName10.Text})
         MainFormTests.Closed(m)
     End Sub
 End Class
