@@ -45,9 +45,10 @@ Partial Public Class frmM
                                                                 cmd0.Click, cmd1.Click, cmd2.Click, cmd3.Click, cmd4.Click, _
                                                                 cmd5.Click, cmd6.Click, cmd7.Click, cmd8.Click, cmd9.Click
         'обработка нажатий на кнопки с числами
-        If Len(txtResult.Text) < NumericUpDown1 Then
+        If Len(txtResult.Text) < NumericUpDown1 Or mode = "r" Then
             ' Mode "r" means the box shows a result or the first operand, so the next digit starts
-            ' a new number. Mode "s" makes later digits append.
+            ' a new number, even when that one fills the length limit. Mode "s" makes later digits
+            ' append.
             If mode = "r" Then
                 txtResult.Text = ""
                 mode = "s"
@@ -329,14 +330,12 @@ Partial Public Class frmM
         TimerProcessFinance.Enabled = True
         If cbCheckUpdate Then
             Try
-                ' Ping throws when there is no connection. Exit Sub then skips everything below:
-                ' read-only modes, tooltips, flag icons, start page handling and the final status
-                ' text.
+                ' Ping throws when there is no connection; the start page then says so and Load goes
+                ' on with the read-only modes, tooltips, flag icons and start page handling below.
                 My.Computer.Network.Ping("www.google.ru")
                 TimerCheckUpdate.Enabled = True
             Catch ex As Exception
                 txtDescription.Text = "Отсутствует подключение к Интернету. Загрузка невозможна."
-                Exit Sub
             End Try
         End If
         ' When read-only, digits can be entered only through the buttons, which still apply the

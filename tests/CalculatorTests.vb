@@ -9,6 +9,7 @@ Public Class CalculatorTests
         Dim f = CalcExcess.My.MyProject.Forms.frmM
         f.Show()
         Application.DoEvents()
+        f.NumericUpDown1 = 40
         f.NumericUpDown2 = 13
         f.CheckBox1 = False
         f.CheckBox2 = False
@@ -50,6 +51,12 @@ Public Class CalculatorTests
         Assert.Equal("20", f.txtResult.Text)
         Press(f.cmdResult)
         Assert.Equal("220", f.txtResult.Text)
+        ' A result or first operand as long as the length limit still gives way to the next number.
+        f.NumericUpDown1 = 3
+        Press(f.cmd1, f.cmd2, f.cmd3, f.cmdPlus, f.cmd4)
+        Assert.Equal("4", f.txtResult.Text)
+        Press(f.cmdResult)
+        Assert.Equal("127", f.txtResult.Text)
         f.Close()
     End Sub
 
