@@ -607,10 +607,10 @@ Partial Public Class frmM
 
     Private Sub CheckUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUpdateToolStripMenuItem.Click
         Try
-            ' Ping serves here only as a connectivity probe before the update dialog. Any
-            ' exception, such as no network or a failed name lookup, is reported as no internet
+            ' Ping serves here only as a connectivity probe before the update dialog. No answer, or
+            ' any exception, such as no network or a failed name lookup, is reported as no internet
             ' connection and CheckUpdate is not opened.
-            My.Computer.Network.Ping("www.google.ru")
+            If Not My.Computer.Network.Ping("www.google.ru") Then Throw New Net.NetworkInformation.PingException("www.google.ru")
             CheckUpdate.ShowDialog()
         Catch ex As Exception
             MsgBox("Отсутствует подключение к Интернету. Проверку обновления произвести невозможно.", MsgBoxStyle.Critical, "Ошибка подключения")

@@ -356,7 +356,7 @@ Partial Public Class frmM
     End Sub
     Private Sub btnCheckUpdate_Click(sender As Object, e As EventArgs) Handles btnCheckUpdate.Click
         Try
-            My.Computer.Network.Ping("www.google.ru")
+            If Not My.Computer.Network.Ping("www.google.ru") Then Throw New Net.NetworkInformation.PingException("www.google.ru")
             CheckUpdate.ShowDialog()
         Catch ex As Exception
             MsgBox("Отсутствует подключение к Интернету. Проверку обновления произвести невозможно.", MsgBoxStyle.Critical, "Ошибка подключения")
@@ -384,7 +384,7 @@ Partial Public Class frmM
         End If
     End Sub
     Private Sub txtSearch_Click(sender As Object, e As EventArgs) Handles txtSearch.Click
-        txtSearch.Text = ""
+        If txtSearch.Text = "Поиск..." Then txtSearch.Text = ""
     End Sub
     Private Sub txtSearch_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSearch.KeyDown
         If e.KeyCode = Keys.Enter Then
@@ -558,9 +558,11 @@ Partial Public Class frmM
         ' Draws a light shadow shifted 2 px right, then the lighter face over it, then the border.
         ' Order matters because each later draw covers the earlier one. Sizes come from the
         ' late-bound sender.
-        e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(235, 235, 235)), New Rectangle(2, 0, sender.Width, sender.Height))
-        e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(249, 249, 249)), New Rectangle(1, 0, sender.Width - 3, sender.Height - 4))
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(214, 214, 214)), 0, 0, sender.Width - 2, sender.Height - 3)
+        Using shadow As New SolidBrush(Color.FromArgb(235, 235, 235)), face As New SolidBrush(Color.FromArgb(249, 249, 249)), border As New Pen(Color.FromArgb(214, 214, 214))
+            e.Graphics.FillRectangle(shadow, New Rectangle(2, 0, sender.Width, sender.Height))
+            e.Graphics.FillRectangle(face, New Rectangle(1, 0, sender.Width - 3, sender.Height - 4))
+            e.Graphics.DrawRectangle(border, 0, 0, sender.Width - 2, sender.Height - 3)
+        End Using
     End Sub
     Private Sub panelAdvancedCalc_Paint(sender As Object, e As PaintEventArgs) Handles panelAdvancedCalc.Paint, panelCalcA1.Paint, panelCalcA2.Paint, panelCalcStr0.Paint, panelCalcStr1.Paint, panelCalcStr2.Paint, panelStringCalc.Paint, _
         panelConv.Paint, panelConv1.Paint, panelConv2.Paint, panelGeo1.Paint, panelGeo2.Paint, panelGeoCalc.Paint, gbPicture.Paint
