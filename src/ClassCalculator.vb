@@ -49,7 +49,8 @@ Public Class ClassCalculator
                     frmM.txtResult.Text = Math.Round(frmM.v1 - y, frmM.VRound)
                     frmM.lblStatusBar.Text = "Выполнено вычитание"
                 Case "\"
-                    frmM.txtResult.Text = Math.Round(frmM.v1 \ y, frmM.VRound)
+                    ' A zero divisor gives what "/" gives, since \ would throw.
+                    frmM.txtResult.Text = Math.Round(If(y = 0, frmM.v1 / 0, frmM.v1 \ y), frmM.VRound)
                     frmM.lblStatusBar.Text = "Выполнено целочисленное деление"
                 Case "M"
                     ' The Mod key's caption starts with "M"; "m" is the power key.
@@ -87,7 +88,9 @@ Public Class ClassCalculator
                     frmM.txtResult.Text = Math.Round(1 / Math.Tan(x), frmM.VRound)
                     frmM.lblStatusBar.Text = "Котангенс числа. Результат в " + units
                 Case "5"
-                    frmM.txtResult.Text = Math.Round(Math.Atan(x), frmM.VRound)
+                    ' The arctangent's result is the angle, so it is the result that is turned into
+                    ' degrees: 1 gives 45.
+                    frmM.txtResult.Text = Math.Round(If(frmM.CheckBox2, Math.Atan(frmM.v1) * (180 / Math.PI), Math.Atan(frmM.v1)), frmM.VRound)
                     frmM.lblStatusBar.Text = "Арктангенс числа. Результат в " + units
                 Case "l"
                     frmM.txtResult.Text = Math.Round(Math.Log(frmM.v1), frmM.VRound)
@@ -155,6 +158,8 @@ Public Class ClassCalculator
     ''' turns it on again.
     ''' </summary>
     Public Sub DotSign()
+        ' After an operation or a result the dot starts the new number, as a digit does.
+        If frmM.mode = "r" Then frmM.txtResult.Text = "" : frmM.mode = "s"
         If frmM.txtResult.Text.Contains(".") = False Then frmM.txtResult.Text += "."
         frmM.cmdDot.Enabled = False
     End Sub

@@ -599,10 +599,12 @@ Partial Public Class frmM
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Unlike the other operation keys, this one leaves every key enabled. Pressing another
-        ' operation before cmdResult therefore replaces v1 and op.
+        ' operation before cmdResult therefore replaces v1 and op. It enables cmdResult, so that
+        ' the stored operation can be computed.
         v1 = Val(txtResult.Text)
         op = "e"
         mode = "r"
+        cmdResult.Enabled = True
     End Sub
 
     Private Sub CheckUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUpdateToolStripMenuItem.Click

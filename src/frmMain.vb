@@ -125,6 +125,9 @@ Partial Public Class frmM
         txtResult.Text = txtResult.Text.Replace(",", ".")
         ' Typing is limited to the same length that numbers() enforces for the digit buttons.
         txtResult.MaxLength = NumericUpDown1
+        ' After an operation or a result a typed digit or "." starts the new number, as a button does
+        ' (in a box that takes typing).
+        If mode = "r" And Not txtResult.ReadOnly And (Char.IsDigit(e.KeyChar) Or e.KeyChar = ".") Then txtResult.Text = "" : mode = "s"
         ' Allows digits, backspace and one "." only; a second dot is rejected once the text
         ' already contains one.
         If Not Char.IsDigit(e.KeyChar) And (e.KeyChar <> "." Or InStr(txtResult.Text, ".") <> 0) And e.KeyChar <> vbBack Then

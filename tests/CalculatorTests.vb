@@ -57,6 +57,27 @@ Public Class CalculatorTests
         Assert.Equal("4", f.txtResult.Text)
         Press(f.cmdResult)
         Assert.Equal("127", f.txtResult.Text)
+        f.NumericUpDown1 = 40
+        ' e^x after a result, when "=" has switched the result key off.
+        Press(f.cmd1, f.Button1, f.cmdResult)
+        Assert.Equal("2.718281828459", f.txtResult.Text)
+        ' Integer division by zero gives what "/" gives.
+        Press(f.cmd7, f.cmdDelen, f.cmd0, f.cmdResult)
+        Dim divided = f.txtResult.Text
+        Press(f.cmd7, f.cmdDelen2, f.cmd0, f.cmdResult)
+        Assert.Equal(divided, f.txtResult.Text)
+        ' The dot and typed digits after an operation start the second operand: 1.5 + .25, 12 + 30.
+        Press(f.cmd1, f.cmdDot, f.cmd5, f.cmdPlus, f.cmdDot, f.cmd2, f.cmd5, f.cmdResult)
+        Assert.Equal("1.75", f.txtResult.Text)
+        Press(f.cmd1, f.cmd2, f.cmdPlus)
+        f.txtResult.SelectionStart = f.txtResult.TextLength
+        For Each c In "30"
+            Dim k As New KeyPressEventArgs(c)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.txtResult, {k})
+            If Not k.Handled Then f.txtResult.SelectedText = c
+        Next
+        Press(f.cmdResult)
+        Assert.Equal("42", f.txtResult.Text)
         f.Close()
     End Sub
 
@@ -87,6 +108,8 @@ Public Class CalculatorTests
         Press(f.cmd3, f.cmd0, f.cmdSin, f.cmdResult)
         Assert.Equal("0.5", f.txtResult.Text)
         Assert.Equal("Синус числа. Результат в градусах", f.lblStatusBar.Text)
+        Press(f.cmd1, f.cmdAtn, f.cmdResult)
+        Assert.Equal("45", f.txtResult.Text)
         f.CheckBox2 = False
         Press(f.cmd3, f.cmd0, f.cmdSin, f.cmdResult)
         Assert.Equal("-0.9880316240929", f.txtResult.Text)
