@@ -41,7 +41,7 @@ Public Class ClassSearch
         ' name matches only when typed run together. "по Цельсию" becomes "ПО ЦЕЛЬСИЮ", which does
         ' not contain "ПОЦЕЛЬСИЮ", and "ЦЕЛЬСИЙ" contains no key at all.
         iVal0 = "ПОЦЕЛЬСИЮ" : iVal1 = "ПОФАРЕНГЕЙТУ" : iVal2 = "ПОКЕЛЬВИНУ" : iVal3 = "ПОРЕОМЮРУ" : iVal4 = "ПОДЕДИЛЮ" : iVal5 = "ПОНЬЮТОНУ"
-        iVal6 = "ПОРёМЕРУ" : iVal7 = "ПОРАНКИНУ" : iVal8 = "ПОГУКУ" : iVal9 = "ПОЛЕЙДЕНУ" : iVal10 = "МИЛЛИГРАММ" : iVal11 = "ГРАММ"
+        iVal6 = "ПОРЕМЕРУ" : iVal7 = "ПОРАНКИНУ" : iVal8 = "ПОГУКУ" : iVal9 = "ПОЛЕЙДЕНУ" : iVal10 = "МИЛЛИГРАММ" : iVal11 = "ГРАММ"
         ' iVal16, iVal21 and iVal22 end in lower-case Latin letters. The Text comparison ignores
         ' case, so they still match the upper-cased query, but only when the query carries that
         ' suffix, as in "УНЦИЯOZ". iVal17 and iVal18 are the only keys with a space, and "ФУНТ" on
