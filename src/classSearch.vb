@@ -102,7 +102,8 @@ Public Class ClassSearch
     ''' Every key is tested in field order and nothing stops the run early, so one query can match
     ''' several keys. Each match rewrites the selections, so the last matching block decides the
     ''' tab, category, unit or figure that ends up shown. A key that contains a shorter key has to
-    ''' be tested after it to win. For example, "КИЛОГРАММВСЕКУНДУ" matches ГРАММ, then КИЛОГРАММ,
+    ''' be tested after it to win; where it is tested before, the shorter key's block also requires
+    ''' the longer key to be absent. For example, "КИЛОГРАММВСЕКУНДУ" matches ГРАММ, then КИЛОГРАММ,
     ''' then КИЛОГРАММВСЕКУНДУ, and ends on Массовая скорость / Килограмм в секунду. When nothing
     ''' matches, no control is touched and the user is not told.
     ''' </summary>
@@ -194,7 +195,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Миллиграмм (мг)"
         End If
 
-        If InStr(iSearch, iVal11, CompareMethod.Text) > 0 Then 'Грамм
+        If InStr(iSearch, iVal11, CompareMethod.Text) > 0 And InStr(iSearch, iVal10, CompareMethod.Text) = 0 Then 'Грамм
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Масса"
             frmM.cbConv.SelectedItem = "Грамм (г)"
@@ -290,7 +291,8 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Миллисекунды"
         End If
 
-        If InStr(iSearch, iVal26, CompareMethod.Text) > 0 Then 'секунды
+        If InStr(iSearch, iVal26, CompareMethod.Text) > 0 And InStr(iSearch, iVal23, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal24, CompareMethod.Text) = 0 And InStr(iSearch, iVal25, CompareMethod.Text) = 0 Then 'секунды
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Время"
             frmM.cbConv.SelectedItem = "Секунды"
@@ -445,7 +447,8 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Сантиметр"
         End If
 
-        If InStr(iSearch, iVal51, CompareMethod.Text) > 0 Then 'метр
+        If InStr(iSearch, iVal51, CompareMethod.Text) > 0 And InStr(iSearch, iVal49, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal50, CompareMethod.Text) = 0 Then 'метр
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Расстояние"
             frmM.cbConv.SelectedItem = "Метр"
@@ -517,7 +520,7 @@ Public Class ClassSearch
         If InStr(iSearch, iVal62, CompareMethod.Text) > 0 Then 'млм.кв
             ' Unlike the other area keys, this one puts "КВ" after the unit name, so
             ' "КВАДРАТНЫЙМИЛЛИМЕТР" does not contain it. The query "МИЛЛИМЕТРКВ" also matches
-            ' МИЛЛИМЕТР and МЕТР; this later block replaces their Расстояние selection.
+            ' МИЛЛИМЕТР; this later block replaces its Расстояние selection.
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Площадь"
             frmM.cbConv.SelectedItem = "Миллиметр кв."
@@ -606,7 +609,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Километр в секунду"
         End If
 
-        If InStr(iSearch, iVal76, CompareMethod.Text) > 0 Then 'м/с
+        If InStr(iSearch, iVal76, CompareMethod.Text) > 0 And InStr(iSearch, iVal75, CompareMethod.Text) = 0 Then 'м/с
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Скорость"
             frmM.cbConv.SelectedItem = "Метр в секунду"
@@ -723,7 +726,8 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Декалитр"
         End If
 
-        If InStr(iSearch, iVal95, CompareMethod.Text) > 0 Then 'литр
+        If InStr(iSearch, iVal95, CompareMethod.Text) > 0 And InStr(iSearch, iVal93, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal94, CompareMethod.Text) = 0 Then 'литр
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Объем"
             frmM.cbConv.SelectedItem = "Литр"
@@ -760,7 +764,7 @@ Public Class ClassSearch
         End If
 
         '-----------------ДАВЛЕНИЕ--------------
-        If InStr(iSearch, iVal101, CompareMethod.Text) > 0 Then 'Бар
+        If InStr(iSearch, iVal101, CompareMethod.Text) > 0 And InStr(iSearch, iVal70, CompareMethod.Text) = 0 Then 'Бар
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Давление"
             frmM.cbConv.SelectedItem = "Бар"
@@ -928,7 +932,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Килограмм на кубометр"
         End If
 
-        If InStr(iSearch, iVal128, CompareMethod.Text) > 0 Then 'г./м.куб
+        If InStr(iSearch, iVal128, CompareMethod.Text) > 0 And InStr(iSearch, iVal127, CompareMethod.Text) = 0 Then 'г./м.куб
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Плотность"
             frmM.cbConv.SelectedItem = "Грамм на кубометр"
@@ -946,7 +950,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Килограмм на литр"
         End If
 
-        If InStr(iSearch, iVal131, CompareMethod.Text) > 0 Then 'г./л
+        If InStr(iSearch, iVal131, CompareMethod.Text) > 0 And InStr(iSearch, iVal130, CompareMethod.Text) = 0 Then 'г./л
             ' "ГРАММНАЛИТР" also contains ГРАММ and ЛИТР. It is tested after both, so Плотность
             ' stays selected.
             frmM.CalcTabs.SelectedIndex = 1
@@ -966,7 +970,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Килограмм на куб. см"
         End If
 
-        If InStr(iSearch, iVal134, CompareMethod.Text) > 0 Then 'г./см.куб
+        If InStr(iSearch, iVal134, CompareMethod.Text) > 0 And InStr(iSearch, iVal133, CompareMethod.Text) = 0 Then 'г./см.куб
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Плотность"
             frmM.cbConv.SelectedItem = "Грамм на куб. см"
@@ -1009,7 +1013,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Километр/сек. в кв."
         End If
 
-        If InStr(iSearch, iVal141, CompareMethod.Text) > 0 Then 'м/с2
+        If InStr(iSearch, iVal141, CompareMethod.Text) > 0 And InStr(iSearch, iVal140, CompareMethod.Text) = 0 Then 'м/с2
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Ускорение"
             frmM.cbConv.SelectedItem = "Метр/сек. в кв."
@@ -1058,7 +1062,8 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Миллизиверт"
         End If
 
-        If InStr(iSearch, iVal149, CompareMethod.Text) > 0 Then 'ЗВ
+        If InStr(iSearch, iVal149, CompareMethod.Text) > 0 And InStr(iSearch, iVal147, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal148, CompareMethod.Text) = 0 Then 'ЗВ
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Радиация"
             frmM.cbConv.SelectedItem = "Зиверт"
@@ -1070,7 +1075,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Миллибэр"
         End If
 
-        If InStr(iSearch, iVal151, CompareMethod.Text) > 0 Then 'бэр
+        If InStr(iSearch, iVal151, CompareMethod.Text) > 0 And InStr(iSearch, iVal150, CompareMethod.Text) = 0 Then 'бэр
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Радиация"
             frmM.cbConv.SelectedItem = "Бэр"
@@ -1088,7 +1093,8 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Миллирентген"
         End If
 
-        If InStr(iSearch, iVal154, CompareMethod.Text) > 0 Then 'Р
+        If InStr(iSearch, iVal154, CompareMethod.Text) > 0 And InStr(iSearch, iVal152, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal153, CompareMethod.Text) = 0 Then 'Р
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Радиация"
             frmM.cbConv.SelectedItem = "Рентген"
@@ -1106,7 +1112,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Рад"
         End If
 
-        If InStr(iSearch, iVal157, CompareMethod.Text) > 0 Then 'Гр
+        If InStr(iSearch, iVal157, CompareMethod.Text) > 0 And InStr(iSearch, iVal155, CompareMethod.Text) = 0 Then 'Гр
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Радиация"
             frmM.cbConv.SelectedItem = "Грей"
@@ -1167,7 +1173,8 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Резерфорд"
         End If
 
-        If InStr(iSearch, iVal167, CompareMethod.Text) > 0 Then 'Ки
+        If InStr(iSearch, iVal167, CompareMethod.Text) > 0 And InStr(iSearch, iVal164, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal165, CompareMethod.Text) = 0 Then 'Ки
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Радиоактивность"
             frmM.cbConv.SelectedItem = "Кюри"
@@ -1186,7 +1193,9 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Килоджоуль"
         End If
 
-        If InStr(iSearch, iVal170, CompareMethod.Text) > 0 Then 'Дж
+        If InStr(iSearch, iVal170, CompareMethod.Text) > 0 And InStr(iSearch, iVal168, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal169, CompareMethod.Text) = 0 And InStr(iSearch, iVal121, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal122, CompareMethod.Text) = 0 Then 'Дж
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Энергия"
             frmM.cbConv.SelectedItem = "Джоуль"
@@ -1198,7 +1207,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Килокалория"
         End If
 
-        If InStr(iSearch, iVal172, CompareMethod.Text) > 0 Then 'кал
+        If InStr(iSearch, iVal172, CompareMethod.Text) > 0 And InStr(iSearch, iVal171, CompareMethod.Text) = 0 Then 'кал
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Энергия"
             frmM.cbConv.SelectedItem = "Калория"
@@ -1210,7 +1219,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Киловатт-час"
         End If
 
-        If InStr(iSearch, iVal174, CompareMethod.Text) > 0 Then 'Вт.ч
+        If InStr(iSearch, iVal174, CompareMethod.Text) > 0 And InStr(iSearch, iVal173, CompareMethod.Text) = 0 Then 'Вт.ч
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Энергия"
             frmM.cbConv.SelectedItem = "Ватт-час"
@@ -1222,7 +1231,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Ватт-секунда"
         End If
 
-        If InStr(iSearch, iVal176, CompareMethod.Text) > 0 Then 'Эрг
+        If InStr(iSearch, iVal176, CompareMethod.Text) > 0 And InStr(iSearch, iVal120, CompareMethod.Text) = 0 Then 'Эрг
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Энергия"
             frmM.cbConv.SelectedItem = "Эрг"
@@ -1271,7 +1280,9 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Деканьютон"
         End If
 
-        If InStr(iSearch, iVal184, CompareMethod.Text) > 0 Then 'Ньютон
+        If InStr(iSearch, iVal184, CompareMethod.Text) > 0 And InStr(iSearch, iVal5, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal181, CompareMethod.Text) = 0 And InStr(iSearch, iVal182, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal183, CompareMethod.Text) = 0 Then 'Ньютон
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Сила"
             frmM.cbConv.SelectedItem = "Ньютон"
@@ -1295,7 +1306,8 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Тонна-сила"
         End If
 
-        If InStr(iSearch, iVal188, CompareMethod.Text) > 0 Then 'кг.с
+        If InStr(iSearch, iVal188, CompareMethod.Text) > 0 And InStr(iSearch, iVal119, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal178, CompareMethod.Text) = 0 Then 'кг.с
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Сила"
             frmM.cbConv.SelectedItem = "Килограмм-сила"
@@ -1307,7 +1319,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Грейв-сила"
         End If
 
-        If InStr(iSearch, iVal190, CompareMethod.Text) > 0 Then 'гс
+        If InStr(iSearch, iVal190, CompareMethod.Text) > 0 And InStr(iSearch, iVal188, CompareMethod.Text) = 0 Then 'гс
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Сила"
             frmM.cbConv.SelectedItem = "Грамм-сила"
@@ -1319,7 +1331,7 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Миллигрейв-сила"
         End If
 
-        If InStr(iSearch, iVal192, CompareMethod.Text) > 0 Then 'фунт-сила
+        If InStr(iSearch, iVal192, CompareMethod.Text) > 0 And InStr(iSearch, iVal111, CompareMethod.Text) = 0 Then 'фунт-сила
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Сила"
             frmM.cbConv.SelectedItem = "Фунт-сила"
@@ -1382,13 +1394,13 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Килограмм силы - сантиметр"
         End If
 
-        If InStr(iSearch, iVal202, CompareMethod.Text) > 0 Then 'Грамм силы - метр
+        If InStr(iSearch, iVal202, CompareMethod.Text) > 0 And InStr(iSearch, iVal200, CompareMethod.Text) = 0 Then 'Грамм силы - метр
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Момент силы"
             frmM.cbConv.SelectedItem = "Грамм силы - метр"
         End If
 
-        If InStr(iSearch, iVal203, CompareMethod.Text) > 0 Then 'Грамм силы - сантиметр
+        If InStr(iSearch, iVal203, CompareMethod.Text) > 0 And InStr(iSearch, iVal201, CompareMethod.Text) = 0 Then 'Грамм силы - сантиметр
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Момент силы"
             frmM.cbConv.SelectedItem = "Грамм силы - сантиметр"
@@ -1439,19 +1451,22 @@ Public Class ClassSearch
             frmM.cbConv.SelectedItem = "Градус"
         End If
 
-        If InStr(iSearch, iVal211, CompareMethod.Text) > 0 Then 'Град
+        If InStr(iSearch, iVal211, CompareMethod.Text) > 0 And InStr(iSearch, iVal210, CompareMethod.Text) = 0 Then 'Град
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Угловая мера"
             frmM.cbConv.SelectedItem = "Град"
         End If
 
-        If InStr(iSearch, iVal212, CompareMethod.Text) > 0 Then 'Минута
+        If InStr(iSearch, iVal212, CompareMethod.Text) > 0 And InStr(iSearch, iVal81, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal83, CompareMethod.Text) = 0 Then 'Минута
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Угловая мера"
             frmM.cbConv.SelectedItem = "Минута"
         End If
 
-        If InStr(iSearch, iVal213, CompareMethod.Text) > 0 Then 'Секунда
+        If InStr(iSearch, iVal213, CompareMethod.Text) > 0 And InStr(iSearch, iVal82, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal84, CompareMethod.Text) = 0 And InStr(iSearch, iVal85, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal175, CompareMethod.Text) = 0 Then 'Секунда
             frmM.CalcTabs.SelectedIndex = 1
             frmM.ListBox1.SelectedItem = "Угловая мера"
             frmM.cbConv.SelectedItem = "Секунда"
@@ -1713,7 +1728,8 @@ Public Class ClassSearch
             frmM.cbFormalList.SelectedIndex = 0
         End If
 
-        If InStr(iSearch, iVal254, CompareMethod.Text) > 0 Then 'Сфера
+        If InStr(iSearch, iVal254, CompareMethod.Text) > 0 And InStr(iSearch, iVal107, CompareMethod.Text) = 0 And
+           InStr(iSearch, iVal108, CompareMethod.Text) = 0 Then 'Сфера
             frmM.CalcTabs.SelectedIndex = 2
             frmM.ListBox2.SelectedItem = "Сфера"
             frmM.cbFormalList.SelectedIndex = 0
@@ -1797,7 +1813,10 @@ Public Class ClassSearch
             frmM.cbFormalList.SelectedIndex = 1
         End If
 
-        If InStr(iSearch, iVal267, CompareMethod.Text) > 0 Then 'Куб
+        If InStr(iSearch, iVal267, CompareMethod.Text) > 0 And InStr(iSearch, "КУБИЧЕСКИЙ", CompareMethod.Text) = 0 And
+           InStr(iSearch, "НАКУБ", CompareMethod.Text) = 0 Then 'Куб
+            ' The cubic units' keys hold КУБ within КУБИЧЕСКИЙ or НАКУБ; such queries keep their
+            ' converter selection.
             frmM.CalcTabs.SelectedIndex = 2
             frmM.ListBox2.SelectedItem = "Параллелепипед"
             frmM.cbFormalList.SelectedIndex = 1
