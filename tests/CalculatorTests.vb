@@ -70,12 +70,7 @@ Public Class CalculatorTests
         Press(f.cmd1, f.cmdDot, f.cmd5, f.cmdPlus, f.cmdDot, f.cmd2, f.cmd5, f.cmdResult)
         Assert.Equal("1.75", f.txtResult.Text)
         Press(f.cmd1, f.cmd2, f.cmdPlus)
-        f.txtResult.SelectionStart = f.txtResult.TextLength
-        For Each c In "30"
-            Dim k As New KeyPressEventArgs(c)
-            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.txtResult, {k})
-            If Not k.Handled Then f.txtResult.SelectedText = c
-        Next
+        TypeInto(f.txtResult, "30")
         Press(f.cmdResult)
         Assert.Equal("42", f.txtResult.Text)
         f.Close()

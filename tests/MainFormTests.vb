@@ -35,12 +35,7 @@ Public Class MainFormTests
         Assert.Equal("1.75", f.txtResult.Text)
         ' Digits typed after an operation start the second operand too: 12 + 30.
         Press(f.cmd1, f.cmd2, f.cmdPlus)
-        f.txtResult.SelectionStart = f.txtResult.TextLength
-        For Each c In "30"
-            Dim k As New KeyPressEventArgs(c)
-            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtResult, {k})
-            If Not k.Handled Then f.txtResult.SelectedText = c
-        Next
+        TypeInto(f.txtResult, "30")
         Press(f.cmdResult)
         Assert.Equal("42", f.txtResult.Text)
         ' A first operand or a result at the length limit is still replaced by the next number.

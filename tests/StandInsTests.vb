@@ -35,6 +35,16 @@ Module StandIns
         End If
     End Sub
 
+    ''' <summary>Types the text at the end of the box, each key through its KeyPress as the keyboard does.</summary>
+    Sub TypeInto(box As TextBox, text As String)
+        box.SelectionStart = box.TextLength
+        For Each c In text
+            Dim k As New KeyPressEventArgs(c)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {k})
+            If Not k.Handled Then box.SelectedText = c
+        Next
+    End Sub
+
     ''' <summary>
     ''' Runs act; each window that opens meanwhile is handed to answer (which must close it) and
     ''' its title is returned.
