@@ -114,9 +114,8 @@ Partial Public Class ClassFinance
     ''' </summary>
     Public Sub GetCurValute()
         Dim ValuteUrl As String
-        ' The date is added through DateTime.ToString(), so the query text follows the current
-        ' culture's date and time format.
-        ValuteUrl = "http://www.cbr.ru/scripts/XML_daily.asp?date_req=" & frmM.dtpValuteDate.Value.ToString
+        ' The service reads the date as day/month/year, whatever the current culture's format.
+        ValuteUrl = "http://www.cbr.ru/scripts/XML_daily.asp?date_req=" & frmM.dtpValuteDate.Value.ToString("dd\/MM\/yyyy")
         Dim ValuteXmlDoc As New Xml.XmlDataDocument
         ' With no resolver, Load does not fetch external DTDs or entities named in the response.
         ValuteXmlDoc.XmlResolver = Nothing
@@ -124,7 +123,9 @@ Partial Public Class ClassFinance
         Dim WebClient As New System.Net.WebClient
         Dim myStream As System.IO.MemoryStream
         Dim Response As Byte()
-        Response = WebClient.DownloadData(ValuteUrl)
+        Using WebClient
+            Response = WebClient.DownloadData(ValuteUrl)
+        End Using
         myStream = New System.IO.MemoryStream(Response)
         ValuteXmlDoc.Load(myStream)
         ' Finds every element named Valute at any depth, not only the direct children of the root.
@@ -135,10 +136,11 @@ Partial Public Class ClassFinance
             ' Fields are read by position: child 0 must be the numeric code, child 2 the nominal
             ' and child 4 the rate text, the roubles for that nominal (e.g. 100 yen), so the rate of
             ' one unit is their quotient. A node with fewer than five children throws here. The
-            ' string-to-Double conversion is implicit, which parses with the current culture's
-            ' decimal separator. Text that does not parse throws InvalidCastException, and fields
-            ' set earlier in the loop keep their new values.
-            Dim Rate As Double = ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim / ValuteXmlNode(i).ChildNodes.Item(2).InnerText.Trim
+            ' service writes the rate with a decimal comma, which is rewritten to the current
+            ' culture's decimal separator that the implicit string-to-Double conversion reads.
+            ' Text that does not parse throws InvalidCastException, and fields set earlier in the
+            ' loop keep their new values.
+            Dim Rate As Double = Replace(ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim, ",", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator) / ValuteXmlNode(i).ChildNodes.Item(2).InnerText.Trim
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "036" Then
                 vAUD = Rate
             End If

@@ -59,6 +59,17 @@ Public Class FinanceTests
         f.cbValute.SelectedIndex = 0
         enter()
         Assert.Equal(Math.Round(100 / 77.9023, 4).ToString, f.lvValuteConv.Items(9).SubItems(1).Text)
+        ' With the month first in the culture's dates, 2 March still gets the rates of 1 March,
+        ' not those of 3 February, and the service's decimal commas are read as such.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            f.dtpValuteDate.Value = New Date(2016, 3, 2)
+            enter()
+            Assert.Equal(Math.Round(100 / 75.9406, 4).ToString, f.lvValuteConv.Items(9).SubItems(1).Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         f.btnErase.PerformClick()
         Assert.Equal("0", f.txtValValute.Text)
         Assert.All(f.lvValuteConv.Items.Cast(Of ListViewItem)(), Sub(r) Assert.Equal("0", r.SubItems(1).Text))
