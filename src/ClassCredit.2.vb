@@ -46,18 +46,17 @@ Partial Public Class ClassCredit
                 CreditSum = CDec(frmM.txtCreditSum.Text - FirstPaid)
             End If
             If frmM.cboxCreditFirstPaid.SelectedIndex = 1 Then
-                ' Val accepts only a period as the decimal separator and stops at the first
-                ' character it cannot read, so "12,5" reads as 12. The percentage branch above
-                ' converts by the current culture instead. FirstPaid is not set on this path.
-                CreditSum = CDec(Val(frmM.txtCreditSum.Text) - Val(frmM.txtCreditFirstPaid.Text))
+                ' The amount is converted by the current culture, as in the percentage branch
+                ' above. FirstPaid is not set on this path.
+                CreditSum = CDec(frmM.txtCreditSum.Text - frmM.txtCreditFirstPaid.Text)
             End If
         End If
 
         'Вычисление процентной ставки в месяц по кредиту
-        frmM.txtCreditPercent.Text = Replace(frmM.txtCreditPercent.Text, ".", ",", , , CompareMethod.Binary)
-        ' The rate text has just had periods replaced by commas, in the text box itself, so a rate
-        ' typed as 7.5 is read as seven and a half where the comma is the decimal separator. Index
-        ' 0 means an annual rate: 12 / 12 / 100 = 0.01 a month.
+        frmM.txtCreditPercent.Text = Replace(frmM.txtCreditPercent.Text, ".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, , , CompareMethod.Binary)
+        ' The rate text has just had periods replaced by the current culture's decimal separator,
+        ' in the text box itself, so a rate typed as 7.5 is read as seven and a half whichever
+        ' separator the culture uses. Index 0 means an annual rate: 12 / 12 / 100 = 0.01 a month.
         If frmM.cbCreditPercentMY.SelectedIndex = 0 Then
             PercentSt = CDec(frmM.txtCreditPercent.Text / 12 / 100)
         Else
@@ -84,8 +83,8 @@ Partial Public Class ClassCredit
         End If
 
         'Вычисление разовой комиссии
-        frmM.txtCreditOneComm.Text = Replace(frmM.txtCreditOneComm.Text, ".", ",", , , CompareMethod.Binary)
-        ' Same period-to-comma rewrite as for the rate. This runs after CreditSum is set, so a
+        frmM.txtCreditOneComm.Text = Replace(frmM.txtCreditOneComm.Text, ".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, , , CompareMethod.Binary)
+        ' Same rewrite of periods as for the rate. This runs after CreditSum is set, so a
         ' percentage fee is charged on the amount left after the down payment: 1.5 on 80000 gives
         ' 1200. OneCom is one amount for the whole loan and is never divided by the term.
         If frmM.cbCreditOneComm.SelectedIndex = 0 Then
@@ -95,7 +94,7 @@ Partial Public Class ClassCredit
         End If
 
         'Вычисление регулярной комиссии
-        frmM.txtCreditRegComm.Text = Replace(frmM.txtCreditRegComm.Text, ".", ",", , , CompareMethod.Binary)
+        frmM.txtCreditRegComm.Text = Replace(frmM.txtCreditRegComm.Text, ".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, , , CompareMethod.Binary)
         ' RegCom is the total for the whole term, and every later use divides it back by
         ' CountPerPaid. Example: 0.1 on 80000 over 24 months gives 1920, shown as 80 a month. With
         ' neither index 0 nor 1 selected, RegCom is not assigned in this call.
@@ -1150,7 +1149,7 @@ Partial Public Class ClassCredit
             frmM.lblCreditEffect.Visible = False
 
             ' CDec reads by the current culture and throws on empty or non-numeric text. This text
-            ' is not given the period-to-comma rewrite.
+            ' is not given the rewrite of periods.
             Dim VPL As Decimal = CDec(frmM.txtCreditPrePay.Text)
             Dim MaxCP As Double
             ' VP1 to VP24 are the principal parts as Double, while the balances Diff2 to Diff24
@@ -1192,12 +1191,12 @@ Partial Public Class ClassCredit
                     MaxCP = Math.Round(CreditSum / VPL, 0)
 
                     ' These three labels are rewritten in every month from 2 to 24, so after the
-                    ' loop they hold the values of the last of those months. Each combines
-                    ' CreditSum, the whole-payment estimate VPL * MaxCP, and that month's balance
-                    ' and interest.
+                    ' loop they hold the values of the last of those months. Each combines the
+                    ' whole-payment estimate VPL * MaxCP with that month's balance and interest, the
+                    ' first two with CreditSum as well.
                     frmM.lblCreditPercentOnly.Text = Math.Round(CreditSum - VPL * MaxCP + Diff2 + Ob2, 2)
                     frmM.lblCreditPercentAll.Text = Math.Round(CreditSum - VPL * MaxCP + Diff2 + Ob2 + OneCom + RegCom, 2)
-                    frmM.lblCreditSumAll.Text = Math.Round(CreditSum + (VPL * MaxCP) + Diff2 + Ob2 + OneCom + RegCom, 2)
+                    frmM.lblCreditSumAll.Text = Math.Round(VPL * MaxCP + Diff2 + Ob2 + OneCom + RegCom, 2)
 
                 End If
                 'расчет на третий месяц
@@ -1717,6 +1716,12 @@ Partial Public Class ClassCredit
                     ' index dropping below zero once vr - k passes the first row, so terms shorter
                     ' than 24 months are checked back to month 1 and then stop.
                     Try
+                        ' The checks lower the counter by months, so a term given in years is
+                        ' first given in months: 2 years become 24 months.
+                        If frmM.cbCreditPeriodMY.SelectedIndex <> 0 Then
+                            frmM.nudCreditPeriod.Value = CountPerPaid
+                            frmM.cbCreditPeriodMY.SelectedIndex = 0
+                        End If
                         ' Checks the payment cells from the last month backwards. A negative
                         ' payment in the row at index vr - k removes that row, lowers the period
                         ' counter by k and clicks Apply, so the new term ends just before the
@@ -1726,10 +1731,9 @@ Partial Public Class ClassCredit
                         ' from 5 to 4.
                         If Val(frmM.lvCreditDetails.Items(vr - 1).SubItems(2).Text) < 0 Then
                             frmM.lvCreditDetails.Items(vr - 1).Remove()
-                            ' The counter is lowered in its own unit, which is years when
-                            ' cbCreditPeriodMY is not 0. A NumericUpDown throws when Value is set
-                            ' below its Minimum. The Catch swallows that after the row has already
-                            ' been removed and before Apply is clicked.
+                            ' A NumericUpDown throws when Value is set below its Minimum. The
+                            ' Catch swallows that after the row has already been removed and
+                            ' before Apply is clicked.
                             frmM.nudCreditPeriod.Value -= 1
                             ' PerformClick raises btnApply's Click event at once. Exit Sub then
                             ' stops this pass, so the summary list and the warning at the end are

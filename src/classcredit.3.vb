@@ -62,10 +62,11 @@ Partial Public Class ClassCredit
             frmM.cboxCreditFirstPaid.Items.Add("% от суммы кредита")
             frmM.cboxCreditFirstPaid.Items.Add("₽")
 
-            ' Clearing the items drops the selection, so both fee lists are set back to the
-            ' percent option.
+            ' Clearing the items drops the selection, so both fee lists and the down-payment
+            ' list are set back to the percent option.
             frmM.cbCreditOneComm.SelectedIndex = 0
             frmM.cbCreditRegComm.SelectedIndex = 0
+            frmM.cboxCreditFirstPaid.SelectedIndex = 0
 
         End If
         If frmM.cbCreditSumVal.SelectedIndex = 1 Then
@@ -88,6 +89,7 @@ Partial Public Class ClassCredit
 
             frmM.cbCreditOneComm.SelectedIndex = 0
             frmM.cbCreditRegComm.SelectedIndex = 0
+            frmM.cboxCreditFirstPaid.SelectedIndex = 0
 
         End If
 
@@ -111,6 +113,7 @@ Partial Public Class ClassCredit
 
             frmM.cbCreditOneComm.SelectedIndex = 0
             frmM.cbCreditRegComm.SelectedIndex = 0
+            frmM.cboxCreditFirstPaid.SelectedIndex = 0
         End If
 
     End Sub

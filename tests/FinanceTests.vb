@@ -125,6 +125,17 @@ Public Class FinanceTests
         Assert.Equal((8416.67).ToString, f.lvCreditDetails.Items(11).SubItems(2).Text)
         Assert.Equal((6500).ToString, f.lblCreditPercentOnly.Text)
         Assert.False(f.lblCreditEffect.Visible)
+        ' Where the decimal separator is a period, a rate of 7.5 stays seven and a half.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            f.txtCreditPercent.Text = "7.5"
+            f.cbCreditType.SelectedIndex = 0
+            f.btnApply.PerformClick()
+            Assert.Equal((8675.74).ToString, f.lblCreditOnePaid.Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         f.Close()
     End Sub
 
@@ -145,6 +156,26 @@ Public Class FinanceTests
         Assert.Equal("10000 ₽", f.lvsResult.Items(0).SubItems(2).Text)
         Assert.Equal((3000).ToString, f.lblCreditOnePaid.Text)
         Assert.Equal((1212.71).ToString, f.lvCreditDetails.Items(3).SubItems(3).Text)
+        ' A term of 2 years is cut by months, to the 4 that payments of 3000 need.
+        f.nudCreditPeriod.Value = 2
+        f.cbCreditPeriodMY.SelectedIndex = 1
+        f.btnApply.PerformClick()
+        Assert.Equal(4, f.nudCreditPeriod.Value)
+        Assert.Equal(0, f.cbCreditPeriodMY.SelectedIndex)
+        Assert.Equal(4, f.lvCreditDetails.Items.Count)
+        ' A two-month term counts the borrowed amount once in the total, as longer terms do.
+        f.txtCreditFirstPaid.Text = "0"
+        f.txtCreditPrePay.Text = "4000"
+        Calculate(f, "5000", 2, 2)
+        Assert.Equal((5060.5).ToString, f.lblCreditSumAll.Text)
+        Assert.Equal((5060.5).ToString & " ₽", f.lvsResult.Items(0).SubItems(1).Text)
+        ' Another currency sets the down payment back to a percentage, as the fees.
+        f.cbCreditSumVal.SelectedIndex = 1
+        Assert.Equal(0, f.cboxCreditFirstPaid.SelectedIndex)
+        f.txtCreditFirstPaid.Text = "20"
+        f.txtCreditPrePay.Text = "3000"
+        Calculate(f, "12500", 4, 2)
+        Assert.Equal("10000 $", f.lvsResult.Items(0).SubItems(2).Text)
         f.cbCreditType.SelectedIndex = 0
         Assert.False(f.cbCreditPrePay.Checked Or f.txtCreditPrePay.Enabled)
         f.Close()
