@@ -64,7 +64,9 @@ Public Class frmCECreditMaster
         End If
 
         'Если выбирают платить каждый месяц одинокавую сумму
-        If rbAnnuitent.Checked = True Then
+        If rbYesPrePay.Checked = True Then
+            ' Early repayment disables question 7, so the fixed-payment type set above stays.
+        ElseIf rbAnnuitent.Checked = True Then
             If rbNoPrePay.Checked = False Then
                 rbNoPrePay.Checked = True
             End If
@@ -148,21 +150,29 @@ Public Class frmCECreditMaster
     End Sub
 
     Private Sub txtCreditOneComVal_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCreditOneComVal.TextChanged
-        ' Amount and percentage exclude each other; emptying an already empty box raises no
-        ' TextChanged, so the pair does not keep calling each other.
-        txtCreditOneComPer.Text = ""
+        ' Amount and percentage exclude each other. Only a box that holds text empties the other,
+        ' so the other box's handler, raised by that, leaves the text being typed.
+        If txtCreditOneComVal.Text <> "" Then
+            txtCreditOneComPer.Text = ""
+        End If
     End Sub
 
     Private Sub txtCreditOneComPer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCreditOneComPer.TextChanged
-        txtCreditOneComVal.Text = ""
+        If txtCreditOneComPer.Text <> "" Then
+            txtCreditOneComVal.Text = ""
+        End If
     End Sub
 
     Private Sub txtCreditRegComVal_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCreditRegComVal.TextChanged
-        txtCreditRegComPer.Text = ""
+        If txtCreditRegComVal.Text <> "" Then
+            txtCreditRegComPer.Text = ""
+        End If
     End Sub
 
     Private Sub txtCreditRegComPer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCreditRegComPer.TextChanged
-        txtCreditRegComVal.Text = ""
+        If txtCreditRegComPer.Text <> "" Then
+            txtCreditRegComVal.Text = ""
+        End If
     End Sub
 
     ''' <summary>

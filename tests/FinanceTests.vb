@@ -199,7 +199,8 @@ Public Class FinanceTests
     Public Sub WizardOpensFromTheHelpLinkAndItsAnswersFillTheCreditFields()
         Dim f = OnFinance(1)
         Dim link = f.llblCreditHelp
-        Dim seen = Answering(f, Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))}),
+        Dim clickLink As Action = Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        Dim seen = Answering(f, clickLink,
                              Sub(w)
                                  Dim m = DirectCast(w, CalcExcess.frmCECreditMaster)
                                  m.rbUSD.Checked = True
@@ -224,6 +225,18 @@ Public Class FinanceTests
         Assert.Equal("1", f.txtCreditOneComm.Text)
         Assert.Equal(18, f.lvCreditDetails.Items.Count)
         Assert.Equal("150000 $", f.lvsResult.Items(0).SubItems(2).Text)
+        ' Early repayment reaches the main form as the fixed payment of the sum given.
+        seen = Answering(f, clickLink,
+                         Sub(w)
+                             Dim m = DirectCast(w, CalcExcess.frmCECreditMaster)
+                             m.rbYesPrePay.Checked = True
+                             m.txtCreditPrePay.Text = "30000"
+                             m.OK_Button.PerformClick()
+                         End Sub)
+        Assert.Single(seen)
+        Assert.Equal(2, f.cbCreditType.SelectedIndex)
+        Assert.Equal("30000", f.txtCreditPrePay.Text)
+        Assert.Equal(6, f.lvCreditDetails.Items.Count)
         f.Close()
     End Sub
 
