@@ -59,6 +59,17 @@ Public Class FinanceTests
         f.cbValute.SelectedIndex = 0
         enter()
         Assert.Equal(Math.Round(100 / 77.9023, 4).ToString, f.lvValuteConv.Items(9).SubItems(1).Text)
+        ' With the month first in the culture's dates, 2 March still gets the rates of 1 March,
+        ' not those of 3 February, and the service's decimal commas are read as such.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            f.dtpValuteDate.Value = New Date(2016, 3, 2)
+            enter()
+            Assert.Equal(Math.Round(100 / 75.9406, 4).ToString, f.lvValuteConv.Items(9).SubItems(1).Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         f.btnErase.PerformClick()
         Assert.Equal("0", f.txtValValute.Text)
         Assert.All(f.lvValuteConv.Items.Cast(Of ListViewItem)(), Sub(r) Assert.Equal("0", r.SubItems(1).Text))
@@ -114,6 +125,17 @@ Public Class FinanceTests
         Assert.Equal((8416.67).ToString, f.lvCreditDetails.Items(11).SubItems(2).Text)
         Assert.Equal((6500).ToString, f.lblCreditPercentOnly.Text)
         Assert.False(f.lblCreditEffect.Visible)
+        ' Where the decimal separator is a period, a rate of 7.5 stays seven and a half.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            f.txtCreditPercent.Text = "7.5"
+            f.cbCreditType.SelectedIndex = 0
+            f.btnApply.PerformClick()
+            Assert.Equal((8675.74).ToString, f.lblCreditOnePaid.Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         f.Close()
     End Sub
 
@@ -134,6 +156,26 @@ Public Class FinanceTests
         Assert.Equal("10000 ₽", f.lvsResult.Items(0).SubItems(2).Text)
         Assert.Equal((3000).ToString, f.lblCreditOnePaid.Text)
         Assert.Equal((1212.71).ToString, f.lvCreditDetails.Items(3).SubItems(3).Text)
+        ' A term of 2 years is cut by months, to the 4 that payments of 3000 need.
+        f.nudCreditPeriod.Value = 2
+        f.cbCreditPeriodMY.SelectedIndex = 1
+        f.btnApply.PerformClick()
+        Assert.Equal(4, f.nudCreditPeriod.Value)
+        Assert.Equal(0, f.cbCreditPeriodMY.SelectedIndex)
+        Assert.Equal(4, f.lvCreditDetails.Items.Count)
+        ' A two-month term counts the borrowed amount once in the total, as longer terms do.
+        f.txtCreditFirstPaid.Text = "0"
+        f.txtCreditPrePay.Text = "4000"
+        Calculate(f, "5000", 2, 2)
+        Assert.Equal((5060.5).ToString, f.lblCreditSumAll.Text)
+        Assert.Equal((5060.5).ToString & " ₽", f.lvsResult.Items(0).SubItems(1).Text)
+        ' Another currency sets the down payment back to a percentage, as the fees.
+        f.cbCreditSumVal.SelectedIndex = 1
+        Assert.Equal(0, f.cboxCreditFirstPaid.SelectedIndex)
+        f.txtCreditFirstPaid.Text = "20"
+        f.txtCreditPrePay.Text = "3000"
+        Calculate(f, "12500", 4, 2)
+        Assert.Equal("10000 $", f.lvsResult.Items(0).SubItems(2).Text)
         f.cbCreditType.SelectedIndex = 0
         Assert.False(f.cbCreditPrePay.Checked Or f.txtCreditPrePay.Enabled)
         f.Close()
@@ -157,7 +199,8 @@ Public Class FinanceTests
     Public Sub WizardOpensFromTheHelpLinkAndItsAnswersFillTheCreditFields()
         Dim f = OnFinance(1)
         Dim link = f.llblCreditHelp
-        Dim seen = Answering(f, Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))}),
+        Dim clickLink As Action = Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        Dim seen = Answering(f, clickLink,
                              Sub(w)
                                  Dim m = DirectCast(w, CalcExcess.frmCECreditMaster)
                                  m.rbUSD.Checked = True
@@ -182,6 +225,18 @@ Public Class FinanceTests
         Assert.Equal("1", f.txtCreditOneComm.Text)
         Assert.Equal(18, f.lvCreditDetails.Items.Count)
         Assert.Equal("150000 $", f.lvsResult.Items(0).SubItems(2).Text)
+        ' Early repayment reaches the main form as the fixed payment of the sum given.
+        seen = Answering(f, clickLink,
+                         Sub(w)
+                             Dim m = DirectCast(w, CalcExcess.frmCECreditMaster)
+                             m.rbYesPrePay.Checked = True
+                             m.txtCreditPrePay.Text = "30000"
+                             m.OK_Button.PerformClick()
+                         End Sub)
+        Assert.Single(seen)
+        Assert.Equal(2, f.cbCreditType.SelectedIndex)
+        Assert.Equal("30000", f.txtCreditPrePay.Text)
+        Assert.Equal(6, f.lvCreditDetails.Items.Count)
         f.Close()
     End Sub
 
