@@ -53,9 +53,9 @@ Partial Public Class ClassCredit
         End If
 
         'Вычисление процентной ставки в месяц по кредиту
-        frmM.txtCreditPercent.Text = Replace(frmM.txtCreditPercent.Text, ".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, , , CompareMethod.Binary)
+        frmM.txtCreditPercent.Text = Replace(frmM.txtCreditPercent.Text, ".", frmM.sep, , , CompareMethod.Binary)
         ' The rate text has just had periods replaced by the current culture's decimal separator,
-        ' in the text box itself, so a rate typed as 7.5 is read as seven and a half whichever
+        ' sep, in the text box itself, so a rate typed as 7.5 is read as seven and a half whichever
         ' separator the culture uses. Index 0 means an annual rate: 12 / 12 / 100 = 0.01 a month.
         If frmM.cbCreditPercentMY.SelectedIndex = 0 Then
             PercentSt = CDec(frmM.txtCreditPercent.Text / 12 / 100)
@@ -83,7 +83,7 @@ Partial Public Class ClassCredit
         End If
 
         'Вычисление разовой комиссии
-        frmM.txtCreditOneComm.Text = Replace(frmM.txtCreditOneComm.Text, ".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, , , CompareMethod.Binary)
+        frmM.txtCreditOneComm.Text = Replace(frmM.txtCreditOneComm.Text, ".", frmM.sep, , , CompareMethod.Binary)
         ' Same rewrite of periods as for the rate. This runs after CreditSum is set, so a
         ' percentage fee is charged on the amount left after the down payment: 1.5 on 80000 gives
         ' 1200. OneCom is one amount for the whole loan and is never divided by the term.
@@ -94,7 +94,7 @@ Partial Public Class ClassCredit
         End If
 
         'Вычисление регулярной комиссии
-        frmM.txtCreditRegComm.Text = Replace(frmM.txtCreditRegComm.Text, ".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, , , CompareMethod.Binary)
+        frmM.txtCreditRegComm.Text = Replace(frmM.txtCreditRegComm.Text, ".", frmM.sep, , , CompareMethod.Binary)
         ' RegCom is the total for the whole term, and every later use divides it back by
         ' CountPerPaid. Example: 0.1 on 80000 over 24 months gives 1920, shown as 80 a month. With
         ' neither index 0 nor 1 selected, RegCom is not assigned in this call.

@@ -137,10 +137,10 @@ Partial Public Class ClassFinance
             ' and child 4 the rate text, the roubles for that nominal (e.g. 100 yen), so the rate of
             ' one unit is their quotient. A node with fewer than five children throws here. The
             ' service writes the rate with a decimal comma, which is rewritten to the current
-            ' culture's decimal separator that the implicit string-to-Double conversion reads.
+            ' culture's decimal separator (sep) that the implicit string-to-Double conversion reads.
             ' Text that does not parse throws InvalidCastException, and fields set earlier in the
             ' loop keep their new values.
-            Dim Rate As Double = Replace(ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim, ",", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator) / ValuteXmlNode(i).ChildNodes.Item(2).InnerText.Trim
+            Dim Rate As Double = Replace(ValuteXmlNode(i).ChildNodes.Item(4).InnerText.Trim, ",", frmM.sep) / ValuteXmlNode(i).ChildNodes.Item(2).InnerText.Trim
             If ValuteXmlNode(i).ChildNodes.Item(0).InnerText.Trim = "036" Then
                 vAUD = Rate
             End If

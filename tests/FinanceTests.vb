@@ -16,13 +16,21 @@ Public Class FinanceTests
     End Function
 
     ''' <summary>
-    ''' Types c into box as the keyboard does; True when the box takes it.
+    ''' Runs act as on a system whose decimal separator is a period and whose dates put the month
+    ''' first, as the window's sep reads it at its start there.
     ''' </summary>
-    Private Shared Function Takes(box As TextBox, c As Char) As Boolean
-        Dim e As New KeyPressEventArgs(c)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
-        Return Not e.Handled
-    End Function
+    Private Shared Sub InEnglish(f As CalcExcess.frmM, act As Action)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Dim sep = f.sep
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            f.sep = "."
+            act()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            f.sep = sep
+        End Try
+    End Sub
 
     ''' <summary>
     ''' Enters a credit of sum at 12 % a year over months, of the given type, and clicks Apply.
@@ -61,15 +69,11 @@ Public Class FinanceTests
         Assert.Equal(Math.Round(100 / 77.9023, 4).ToString, f.lvValuteConv.Items(9).SubItems(1).Text)
         ' With the month first in the culture's dates, 2 March still gets the rates of 1 March,
         ' not those of 3 February, and the service's decimal commas are read as such.
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Try
-            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-            f.dtpValuteDate.Value = New Date(2016, 3, 2)
-            enter()
-            Assert.Equal(Math.Round(100 / 75.9406, 4).ToString, f.lvValuteConv.Items(9).SubItems(1).Text)
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
+        InEnglish(f, Sub()
+                         f.dtpValuteDate.Value = New Date(2016, 3, 2)
+                         enter()
+                         Assert.Equal(Math.Round(100 / 75.9406, 4).ToString, f.lvValuteConv.Items(9).SubItems(1).Text)
+                     End Sub)
         f.btnErase.PerformClick()
         Assert.Equal("0", f.txtValValute.Text)
         Assert.All(f.lvValuteConv.Items.Cast(Of ListViewItem)(), Sub(r) Assert.Equal("0", r.SubItems(1).Text))
@@ -126,16 +130,12 @@ Public Class FinanceTests
         Assert.Equal((6500).ToString, f.lblCreditPercentOnly.Text)
         Assert.False(f.lblCreditEffect.Visible)
         ' Where the decimal separator is a period, a rate of 7.5 stays seven and a half.
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Try
-            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-            f.txtCreditPercent.Text = "7.5"
-            f.cbCreditType.SelectedIndex = 0
-            f.btnApply.PerformClick()
-            Assert.Equal((8675.74).ToString, f.lblCreditOnePaid.Text)
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
+        InEnglish(f, Sub()
+                         f.txtCreditPercent.Text = "7.5"
+                         f.cbCreditType.SelectedIndex = 0
+                         f.btnApply.PerformClick()
+                         Assert.Equal((8675.74).ToString, f.lblCreditOnePaid.Text)
+                     End Sub)
         f.Close()
     End Sub
 
@@ -199,7 +199,7 @@ Public Class FinanceTests
     Public Sub WizardOpensFromTheHelpLinkAndItsAnswersFillTheCreditFields()
         Dim f = OnFinance(1)
         Dim link = f.llblCreditHelp
-        Dim clickLink As Action = Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        Dim clickLink As Action = Sub() ClickOn(link)
         Dim seen = Answering(f, clickLink,
                              Sub(w)
                                  Dim m = DirectCast(w, CalcExcess.frmCECreditMaster)

@@ -35,13 +35,20 @@ Module StandIns
         End If
     End Sub
 
-    ''' <summary>Types the text at the end of the box, each key through its KeyPress as the keyboard does.</summary>
+    ''' <summary>
+    ''' Types c into box as the keyboard does; True when the box takes it.
+    ''' </summary>
+    Function Takes(box As TextBox, c As Char) As Boolean
+        Dim e As New KeyPressEventArgs(c)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
+        Return Not e.Handled
+    End Function
+
+    ''' <summary>Types the text at the end of the box, each key as the keyboard does.</summary>
     Sub TypeInto(box As TextBox, text As String)
         box.SelectionStart = box.TextLength
         For Each c In text
-            Dim k As New KeyPressEventArgs(c)
-            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {k})
-            If Not k.Handled Then box.SelectedText = c
+            If Takes(box, c) Then box.SelectedText = c
         Next
     End Sub
 
