@@ -6,7 +6,7 @@ Public Class ClassGeometry
 
     ''' <summary>
     ''' Фигура|Вид|Что известно|Исходные данные|Результаты. The first three are the strings that
-    ''' MainForm.5.vb's cmdResultGeo_Click compares, in the order ClassSearch selects kinds by index
+    ''' MainForm.Geometry.vb's cmdResultGeo_Click compares, in the order ClassSearch selects kinds by index
     ''' (it solves Трапеция and Ромб whatever their kind, so each has one); data and results are the captions of Value12…Value32 and Result12…Result52, the last word of
     ''' a data caption being the letter the picture shows.
     ''' </summary>
@@ -99,7 +99,7 @@ Public Class ClassGeometry
     End Sub
 
     ''' <summary>
-    ''' The formulas of MainForm.5.vb's cmdResultGeo_Click on frmM's inputs, rounded by the geometry
+    ''' The formulas of MainForm.Geometry.vb's cmdResultGeo_Click on frmM's inputs, rounded by the geometry
     ''' rounding option. As there, a result read again by a later one is read rounded, and each
     ''' choice writes only its own result boxes.
     ''' </summary>
@@ -165,7 +165,7 @@ Public Class ClassGeometry
     End Sub
 
     ''' <summary>
-    ''' Keeps SaveGeo equal to the chosen figure, as MainForm.6.vb's TimerProcessGeo_Tick does.
+    ''' Keeps SaveGeo equal to the chosen figure, as MainForm.ToolsMenuAndTimers.vb's TimerProcessGeo_Tick does.
     ''' </summary>
     Public Sub TimerProcessGeo()
         If frmM.ListBox2.SelectedIndex <> -1 Then frmM.SaveGeo = frmM.ListBox2.SelectedIndex
