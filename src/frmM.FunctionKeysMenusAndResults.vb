@@ -774,7 +774,7 @@ Partial Public Class frmM
     Private Sub ListBox2_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         ' Same order as the converter list: ListboxGeo first, then the fields are cleared through
         ' btnErase.
-        cGepmetry.ListboxGeo()
+        cGeometry.ListboxGeo()
         btnErase.PerformClick()
     End Sub
 

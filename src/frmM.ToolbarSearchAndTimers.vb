@@ -102,16 +102,16 @@ Partial Public Class frmM
         End If
     End Sub
     Private Sub TimerProcessGeo_Tick(sender As Object, e As EventArgs) Handles TimerProcessGeo.Tick
-        cGepmetry.TimerProcessGeo()
+        cGeometry.TimerProcessGeo()
     End Sub
     Private Sub TimerProcessConv_Tick(sender As Object, e As EventArgs) Handles TimerProcessConv.Tick
         cConverter.TimerProcessConv()
     End Sub
     Private Sub cbFormalList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbFormalList.SelectedIndexChanged
-        cGepmetry.FormulaGeo()
+        cGeometry.FormulaGeo()
     End Sub
     Private Sub cbFormalList2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbFormalList2.SelectedIndexChanged
-        cGepmetry.Formula2Geo()
+        cGeometry.Formula2Geo()
     End Sub
     Private Sub Value12_KeyDown(sender As Object, e As KeyEventArgs) Handles Value12.KeyDown, ValueConv.KeyDown, txtResultString.KeyDown, txtValValute.KeyDown
         ' Enter triggers apply. SuppressKeyPress stops the key from reaching the text box.
@@ -136,7 +136,7 @@ Partial Public Class frmM
         System.Diagnostics.Process.Start("http://calcexcess.example/support/bug-report-ru.html")
     End Sub
     Private Sub lblPicture_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
-        cGepmetry.lblPicture()
+        cGeometry.lblPicture()
     End Sub
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureGeo.Click
         gbPicture.Visible = False
@@ -187,7 +187,7 @@ Partial Public Class frmM
             ' ResultGeo runs synchronously on the UI thread, so the button stays disabled until it
             ' returns.
             btnApply.Enabled = False
-            cGepmetry.ResultGeo()
+            cGeometry.ResultGeo()
             btnApply.Enabled = True
         End If
         If CalcTabs.SelectedIndex = 3 Then
@@ -248,7 +248,7 @@ Partial Public Class frmM
             lblStatusBar.Text = "Нажмите F1 для просмотра справки в Интернете"
         End If
         If CalcTabs.SelectedIndex = 2 Then
-            cGepmetry.EraseGeo()
+            cGeometry.EraseGeo()
             lblStatusBar.Text = "Нажмите F1 для просмотра справки в Интернете"
         End If
         If CalcTabs.SelectedIndex = 3 Then
@@ -397,7 +397,7 @@ Partial Public Class frmM
         lblResGeoName.Font = New Font(lblResGeoName.Font, FontStyle.Underline Or FontStyle.Bold)
         lblPicture.ForeColor = Color.Black
         lblPicture.Font = New Font(lblPicture.Font, FontStyle.Bold)
-        cGepmetry.lblPicture()
+        cGeometry.lblPicture()
         ' The picture and the result fields share space, so showing one hides the other;
         ' lblResGeoName_Click reverses this.
         gbPicture.Visible = True

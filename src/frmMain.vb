@@ -11,7 +11,7 @@ Partial Public Class frmM
     Inherits System.Windows.Forms.Form
 
     Dim cConverter As New ClassConverter
-    Dim cGepmetry As New ClassGeometry
+    Dim cGeometry As New ClassGeometry
     Dim cCalculator As New ClassCalculator
     Dim cOptions As New ClassOptions
     Dim cSearch As New ClassSearch
