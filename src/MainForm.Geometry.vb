@@ -296,7 +296,8 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Runs synchronously inside every Text assignment, so any Val read of a result box later in
     ''' cmdResultGeo_Click already sees a dot. Val accepts only a dot as the decimal separator and
-    ''' would stop at a comma.
+    ''' would stop at a comma. String.Replace, not VB's Replace: that turns an empty text into
+    ''' Nothing, for which Mono raises TextChanged again without end.
     ''' </summary>
     Private Sub Result12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Result12.TextChanged
         Result12.Text = Result12.Text.Replace(",", ".")

@@ -289,7 +289,8 @@ Partial Public Class MainForm
 
     Private Sub txtResult_TextChanged_1(sender As Object, e As EventArgs) Handles txtResult.TextChanged
         ' Assigning Text back raises this event again. The second pass finds no comma, so the
-        ' value is unchanged and the event stops there.
+        ' value is unchanged and the event stops there. String.Replace, not VB's Replace: that
+        ' turns an empty text into Nothing, for which Mono raises TextChanged again without end.
         txtResult.Text = txtResult.Text.Replace(",", ".")
         txtResult.MaxLength = Convert.ToInt32(frmOptions.NumericUpDown1.Value)
         'нельзя в начале набора вводить

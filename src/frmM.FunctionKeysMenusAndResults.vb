@@ -720,8 +720,9 @@ Partial Public Class frmM
     Private Sub Result1_TextChanged(sender As System.Object, e As System.EventArgs) Handles Result1.TextChanged
         ' A typed comma is turned into "." so the text stays readable by Val, which stops at a
         ' comma ("2,5" would read as 2). Assigning Text raises TextChanged again, but the second
-        ' pass finds no comma and changes nothing. Every ResultN handler below keeps the same
-        ' rule.
+        ' pass finds no comma and changes nothing. It is String.Replace, not VB's Replace: that
+        ' turns an empty text into Nothing, for which Mono raises TextChanged again without end.
+        ' Every ResultN handler below keeps the same rule.
         Result1.Text = Result1.Text.Replace(",", ".")
     End Sub
 

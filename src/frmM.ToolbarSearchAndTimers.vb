@@ -6,7 +6,7 @@ Partial Public Class frmM
 
     Private Sub Result52_TextChanged(sender As Object, e As EventArgs) Handles Result52.TextChanged
         ' Setting Text here raises TextChanged again. The nested call finds no comma, so the
-        ' recursion ends.
+        ' recursion ends (with String.Replace, as for Result1).
         Result52.Text = Result52.Text.Replace(",", ".")
     End Sub
     Private Sub PreferencesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PreferencesToolStripMenuItem.Click

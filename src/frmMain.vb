@@ -137,6 +137,8 @@ Partial Public Class frmM
 
     Private Sub txtResult_TextChanged_1(sender As Object, e As EventArgs) Handles txtResult.TextChanged
         'запрет на введение нуля в начало числа
+        ' String.Replace, not VB's Replace: that turns an empty text into Nothing, for which Mono
+        ' raises TextChanged again without end.
         txtResult.Text = txtResult.Text.Replace(",", ".")
         txtResult.MaxLength = NumericUpDown1
         ' With the text exactly "0", the zero button is disabled so the number cannot start with
