@@ -65,7 +65,8 @@ Partial Public Class frmM
     End Sub
 
     ''' <summary>
-    ''' News and video open the server's links; the other links open the program's own pages.
+    ''' News and video open the server's links; the other links open the program's own pages, help and
+    ''' bug report through the toolbar's and the menu's handlers.
     ''' </summary>
     Private Sub StartPageLinks_Click(sender As Object, e As EventArgs) Handles llblNews1.LinkClicked, llblNews2.LinkClicked, llblNews3.LinkClicked, llblVideo.LinkClicked, pbVideo.Click,
                                                                           llblNewsAll.LinkClicked, llblCenterHelp.LinkClicked, llblFaq.LinkClicked, llblBugReport.LinkClicked, llblBlog.LinkClicked
@@ -74,9 +75,9 @@ Partial Public Class frmM
         If sender Is llblNews3 Then Process.Start(aNews3link)
         If sender Is llblVideo Or sender Is pbVideo Then Process.Start(aVideo1link)
         If sender Is llblNewsAll Then Process.Start("http://calcexcess.example/news.html")
-        If sender Is llblCenterHelp Then Process.Start("http://calcexcess.example/help.html")
+        If sender Is llblCenterHelp Then btnHelp_Click(sender, e)
         If sender Is llblFaq Then Process.Start("http://calcexcess.example/faq.html")
-        If sender Is llblBugReport Then Process.Start("http://calcexcess.example/support/bug-report-ru.html")
+        If sender Is llblBugReport Then BugReportToolStripMenuItem_Click(sender, e)
         If sender Is llblBlog Then Process.Start("http://calcexcess.example/blog.html")
     End Sub
 
