@@ -317,7 +317,7 @@ Partial Public Class frmM
         cmdResult.Enabled = False
         ' The two heights differ by 25 pixels, the space taken by the status strip (675 hidden,
         ' 700 shown).
-        If StatusBarToolStripMenuItem.Checked = False Then StatusStrip1.Visible = False : Me.Height = 675 Else : StatusStrip1.Visible = True : Me.Height = 700
+        If StatusBarToolStripMenuItem.Checked = False Then StatusStrip1.Visible = False : Me.Height = 675 Else StatusStrip1.Visible = True : Me.Height = 700
         'Финансовый расчет
         cFinance.AddValuteCb()
         'Финансовые калькуляторы
@@ -345,8 +345,8 @@ Partial Public Class frmM
         End If
         ' When read-only, digits can be entered only through the buttons, which still apply the
         ' NumericUpDown1 length limit.
-        If CheckBox3 = True Then txtResult.ReadOnly = True Else : txtResult.ReadOnly = False
-        If cbDontEnterFiz Then txtResultString.ReadOnly = True Else : txtResultString.ReadOnly = False
+        If CheckBox3 = True Then txtResult.ReadOnly = True Else txtResult.ReadOnly = False
+        If cbDontEnterFiz Then txtResultString.ReadOnly = True Else txtResultString.ReadOnly = False
         If CheckBox4 = True Then
             tips.Active = True
             tips.SetToolTip(cmdErase, "Очистить")

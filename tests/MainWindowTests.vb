@@ -45,12 +45,24 @@ Public Class MainWindowTests
         o.cbDontStartPage.Checked = False
         o.OK_Button.PerformClick()
         Assert.Equal(0, f.CalcTabs.TabPages.IndexOf(f.tabStart))
-        f.StatusBarToolStripMenuItem.PerformClick()
+        ' The status bar hidden and both keyboard bans ticked come back at the next start.
         Dim shown = f.StatusStrip1.Visible
+        If shown Then f.StatusBarToolStripMenuItem.PerformClick()
+        f.PreferencesToolStripMenuItem.PerformClick()
+        o.CheckBox3.Checked = True
+        o.cbDontEnterFiz.Checked = True
+        o.OK_Button.PerformClick()
         f.Close()
         f = Started()
-        Assert.Equal(shown, f.StatusStrip1.Visible)
-        f.StatusBarToolStripMenuItem.PerformClick()
+        Assert.False(f.StatusStrip1.Visible)
+        Assert.False(f.StatusBarToolStripMenuItem.Checked)
+        Assert.True(f.txtResult.ReadOnly)
+        Assert.True(f.txtResultString.ReadOnly)
+        If shown Then f.StatusBarToolStripMenuItem.PerformClick()
+        f.PreferencesToolStripMenuItem.PerformClick()
+        o.CheckBox3.Checked = False
+        o.cbDontEnterFiz.Checked = False
+        o.OK_Button.PerformClick()
         f.Close()
     End Sub
 
